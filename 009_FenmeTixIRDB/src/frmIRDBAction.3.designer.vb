@@ -1,0 +1,67 @@
+Partial Class frmIRDBAction
+	Inherits FenmeTix.Utility.FormEx
+#Region "Windows Form Designer generated code "
+	Public WithEvents _chkDefault_6 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkEZ_6 As System.Windows.Forms.CheckBox
+	Public WithEvents _lblIP_6 As System.Windows.Forms.Label
+	Public WithEvents _lblPort_6 As System.Windows.Forms.Label
+	Public WithEvents _frmMode_6 As System.Windows.Forms.GroupBox
+	Public WithEvents _txtAction_5 As System.Windows.Forms.TextBox
+	Public WithEvents _txtHC2_5 As System.Windows.Forms.TextBox
+	Public WithEvents _txtRepeat_5 As System.Windows.Forms.TextBox
+	Public WithEvents _txtArg_5 As System.Windows.Forms.TextBox
+	Public WithEvents _txtValue_5 As System.Windows.Forms.TextBox
+	Public WithEvents _txtAdr_5 As System.Windows.Forms.TextBox
+	Public WithEvents _txtHC1_5 As System.Windows.Forms.TextBox
+	Public WithEvents _cmbTyp_5 As System.Windows.Forms.ComboBox
+	Public WithEvents _txtSWert_5 As System.Windows.Forms.TextBox
+	Public WithEvents _txtSNr_5 As System.Windows.Forms.TextBox
+	Public WithEvents _optLong_5 As System.Windows.Forms.RadioButton
+	Public WithEvents _optShort_5 As System.Windows.Forms.RadioButton
+	Public WithEvents _Label8_5 As System.Windows.Forms.Label
+	Public WithEvents _Label7_5 As System.Windows.Forms.Label
+	Public WithEvents _Label6_5 As System.Windows.Forms.Label
+	Public WithEvents _Label5_5 As System.Windows.Forms.Label
+	Public WithEvents _Label4_5 As System.Windows.Forms.Label
+	Public WithEvents _Label3_5 As System.Windows.Forms.Label
+	Public WithEvents _Label2_5 As System.Windows.Forms.Label
+	Public WithEvents _Label1_5 As System.Windows.Forms.Label
+	Public WithEvents _frmEZ_5 As System.Windows.Forms.GroupBox
+	Public WithEvents _txtIP_20 As System.Windows.Forms.TextBox
+	Public WithEvents _txtIP_21 As System.Windows.Forms.TextBox
+	Public WithEvents _txtIP_22 As System.Windows.Forms.TextBox
+	Public WithEvents _txtIP_23 As System.Windows.Forms.TextBox
+	Public WithEvents _txtPort_5 As System.Windows.Forms.TextBox
+	Public WithEvents _chkUDP_5 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkBinary_5 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkDefault_5 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkEZ_5 As System.Windows.Forms.CheckBox
+	Public WithEvents _lblIP_5 As System.Windows.Forms.Label
+	Public WithEvents _lblPort_5 As System.Windows.Forms.Label
+	Public WithEvents _frmMode_5 As System.Windows.Forms.GroupBox
+	Public WithEvents _txtAction_4 As System.Windows.Forms.TextBox
+	Public WithEvents _txtHC2_4 As System.Windows.Forms.TextBox
+	Public WithEvents _txtRepeat_4 As System.Windows.Forms.TextBox
+	Public WithEvents _txtArg_4 As System.Windows.Forms.TextBox
+	Public WithEvents _txtValue_4 As System.Windows.Forms.TextBox
+	Public WithEvents _txtAdr_4 As System.Windows.Forms.TextBox
+	Public WithEvents _txtHC1_4 As System.Windows.Forms.TextBox
+	Public WithEvents _cmbTyp_4 As System.Windows.Forms.ComboBox
+	Public WithEvents _txtSWert_4 As System.Windows.Forms.TextBox
+	Public WithEvents _txtSNr_4 As System.Windows.Forms.TextBox
+	Public WithEvents _optLong_4 As System.Windows.Forms.RadioButton
+	Public WithEvents _optShort_4 As System.Windows.Forms.RadioButton
+	Public WithEvents _Label8_4 As System.Windows.Forms.Label
+	Public WithEvents _Label7_4 As System.Windows.Forms.Label
+	Public WithEvents _Label6_4 As System.Windows.Forms.Label
+	Public WithEvents _Label5_4 As System.Windows.Forms.Label
+	Public WithEvents _Label4_4 As System.Windows.Forms.Label
+	Public WithEvents _Label3_4 As System.Windows.Forms.Label
+	Public WithEvents _Label2_4 As System.Windows.Forms.Label
+	Public WithEvents _Label1_4 As System.Windows.Forms.Label
+	Public WithEvents _frmEZ_4 As System.Windows.Forms.GroupBox
+	Public WithEvents _txtIP_16 As System.Windows.Forms.TextBox
+	Public WithEvents _txtIP_17 As System.Windows.Forms.TextBox
+	Public WithEvents _txtIP_18 As System.Windows.Forms.TextBox
+#End Region 
+End Class
