@@ -414,6 +414,16 @@ namespace FenmeTix.NET
 			return Send(Request(FenmeTixCommand.FLASHFIRMWARE, file, key, 0, (byte)bus));
 		}
 
+		/// <summary>
+		/// The IR code the server holds for a command (GET_IRCODE): a NETWORKLEARN whose data
+		/// starts with its length byte, or a NETWORKSTATUS.
+		/// </summary>
+		public object GetIRCode(string remote, string command)
+		{
+			object r = Ask(Request(FenmeTixCommand.GET_IRCODE, remote, command, 0, 0), FenmeTixCommand.STATUS_LEARNDIRECT);
+			return r is byte[] ? new NETWORKLEARN((byte[])r) : r;
+		}
+
 		// ---- translator
 
 		/// <summary>

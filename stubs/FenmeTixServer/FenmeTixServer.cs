@@ -16,7 +16,8 @@
 // - LCDSTATUS is answered with type 0x0C (NETWORKLCDSTAT); LISTFILES 0x32 (mode 0 translator,
 //   1 IRDB, 2 HTML files) and FLASHHTML 0x39 are answered with type 0x16, a NUL-ended text.
 // - READ_ANALOG_EX travels as RS232Command: bus in adr, mode in parameter, the number of inputs in
-//   the timeout field, sensor ids as data; mode 16 asks for the OneWire sensor ids.
+//   the timeout field (a mask of the inputs for mode 1), sensor ids as data; mode 16 asks for the
+//   OneWire sensor ids, mode 10 (resolution in bits 6-7) for the temperatures of those ids.
 using System;
 using System.Collections.Generic;
 using System.IO;
@@ -323,6 +324,18 @@ namespace FenmeTix.Stubs
 					Print("SEND remote=" + remote + " command=" + command + " address=0x" + adress.ToString("X8"));
 					Ok(c);
 					break;
+				case FenmeTixCommand.GET_IRCODE:
+					{
+						string[] cmd = Commands(remote) == null ? null : Commands(remote).Find(x => string.Equals(x[0], command, StringComparison.OrdinalIgnoreCase));
+						if (cmd == null || cmd[1] == "") { Status(c, 4, 1, "No IR code for " + remote + " " + command); break; }
+						byte[] code = Hex(cmd[1]);
+						byte[] p = new byte[NETWORKLEARN.size - 8];
+						p[4] = (byte)(code.Length + 1);            // the length counts itself
+						code.CopyTo(p, 5);
+						Print("GETIRCODE remote=" + remote + " command=" + command);
+						Reply(c, FenmeTixCommand.STATUS_LEARNDIRECT, p);
+						break;
+					}
 				case FenmeTixCommand.GETREMOTES:
 					{
 						int count = Math.Max(0, Math.Min(10, remotes.Count - (int)adress));
@@ -641,8 +654,10 @@ namespace FenmeTix.Stubs
 			}
 			else
 			{
-				for (int i = 0; i < n && i < 16; i++)
+				// For the analog inputs the number is a mask of the inputs asked for.
+				for (int i = 0; i < 16; i++)
 				{
+					if ((n >> i & 1) == 0) continue;
 					p[1 + i] = analogModes[i];
 					Put(p, 17 + i * 8, analogValues[i], 2);
 				}

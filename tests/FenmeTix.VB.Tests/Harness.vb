@@ -1,0 +1,75 @@
+Imports System.Collections.Generic
+Imports FenmeTix.NET
+Imports FenmeTix.Stubs
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' The server stand-in in this process, a CalriTix connected to it, and the dialogs' message boxes
+''' answered and recorded instead of waiting for a user.
+''' </summary>
+Public MustInherit Class Harness
+    Implements IDisposable
+
+    Protected ReadOnly server As New FenmeTixServer(AppDomain.CurrentDomain.BaseDirectory)
+    Protected ReadOnly irt As CalriTix
+    ''' <summary>Caption and text of each message box shown, in order.</summary>
+    Protected ReadOnly boxes As New List(Of String)
+    ''' <summary>The button a message box is closed with.</summary>
+    Protected answer As DialogResult = DialogResult.OK
+    Private WithEvents boxTimer As New Timer With {.Interval = 50}
+
+    Protected Sub New()
+        ' German keeps the designed texts and opens no translation file.
+        Utility.Localize.InitTranslation("de")
+        irt = New CalriTix("localhost", server.Start(0))
+        boxTimer.Start()
+    End Sub
+
+    Private Sub boxTimer_Tick(sender As Object, e As EventArgs) Handles boxTimer.Tick
+        For Each f As Form In Application.OpenForms
+            If f.GetType().Name.Contains("MessageBox") Then
+                Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                boxes.Add(f.Text & ": " & If(text Is Nothing, "", CStr(text.GetValue(f))))
+                f.DialogResult = answer
+                Exit For
+            End If
+        Next
+    End Sub
+
+    ''' <summary>The open form of that type.</summary>
+    Protected Shared Function OpenForm(name As String) As Form
+        Application.DoEvents()
+        For Each f As Form In Application.OpenForms
+            If f.Name = name Then Return f
+        Next
+        Throw New InvalidOperationException(name & " is not open")
+    End Function
+
+    Protected Shared Function Ctl(Of T As Control)(f As Control, name As String) As T
+        Return CType(f.Controls.Find(name, True)(0), T)
+    End Function
+
+    Protected Shared Sub Click(f As Control, name As String)
+        Ctl(Of Button)(f, name).PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Lets the message loop run for a while (timers, modal boxes).</summary>
+    Protected Shared Sub Pump(ms As Integer)
+        Dim t = Date.Now.AddMilliseconds(ms)
+        While Date.Now < t
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        End While
+    End Sub
+
+    Public Overridable Sub Dispose() Implements IDisposable.Dispose
+        boxTimer.Dispose()
+        For Each f In New List(Of Form)(Application.OpenForms.Cast(Of Form))
+            f.Dispose()
+        Next
+        irt.Close()
+        server.Stop()
+    End Sub
+End Class
