@@ -30,7 +30,10 @@ namespace FenmeTix.NET
 		readonly Queue<STATUSINFO> replies = new Queue<STATUSINFO>();
 		Thread receiver;
 
-		public CalriTix(string host) : this(host, DefaultPort) { }
+		/// <summary>
+		/// host, or host:port.
+		/// </summary>
+		public CalriTix(string host) : this(host.Split(':')[0], host.Contains(":") ? int.Parse(host.Split(':')[1]) : DefaultPort) { }
 
 		public CalriTix(string host, int port)
 		{
