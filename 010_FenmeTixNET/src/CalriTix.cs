@@ -368,6 +368,16 @@ namespace FenmeTix.NET
 			return SendNetworkCommand(FenmeTixCommand.SEND, remote, command, 0, 0);
 		}
 
+		/// <summary>
+		/// Learns a command of a remote (LRNCOM) from the next IR code the device receives: a
+		/// NETWORKLEARNSTAT, or a NETWORKSTATUS.
+		/// </summary>
+		public object LearnCommand(string remote, string command)
+		{
+			object r = Ask(Request(FenmeTixCommand.LRNCOM, remote, command, 0, 0), FenmeTixCommand.STATUS_LEARN);
+			return r is byte[] ? new NETWORKLEARNSTAT((byte[])r) : r;
+		}
+
 		public NETWORKSTATUS SendCCFLearnCommand(CCFLEARNCommand cmd)
 		{
 			return Send(cmd);

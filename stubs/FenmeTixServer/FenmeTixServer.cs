@@ -324,6 +324,30 @@ namespace FenmeTix.Stubs
 					Print("SEND remote=" + remote + " command=" + command + " address=0x" + adress.ToString("X8"));
 					Ok(c);
 					break;
+				case FenmeTixCommand.LRNCOM:
+					{
+						if (remote == "" || command == "") { Status(c, 7, 1, "Remote and command needed"); break; }
+						// The device learns the command; it is kept under the remote (made if new).
+						AddCommand(remote, command, "");
+						byte[] p = new byte[264];
+						p[2] = 1;                                  // learned
+						p[3] = 38;                                 // carrier in kHz
+						PutField(p, 4, remote, 80);
+						Put(p, 84, 1, 2);
+						Put(p, 86, Commands(remote).Count, 2);
+						PutField(p, 88, command, 176);
+						Print("LEARN remote=" + remote + " command=" + command);
+						Reply(c, FenmeTixCommand.STATUS_LEARN, p);
+						break;
+					}
+				case FenmeTixCommand.LEARNLINK:
+					{
+						string target = GetText(q, 112, 5400);
+						AddCommand(remote, command, "");
+						Print("LINK remote=" + remote + " command=" + command + " target=" + target);
+						Ok(c);
+						break;
+					}
 				case FenmeTixCommand.GET_IRCODE:
 					{
 						string[] cmd = Commands(remote) == null ? null : Commands(remote).Find(x => string.Equals(x[0], command, StringComparison.OrdinalIgnoreCase));

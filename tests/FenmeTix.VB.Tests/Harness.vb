@@ -17,6 +17,8 @@ Public MustInherit Class Harness
     Protected ReadOnly boxes As New List(Of String)
     ''' <summary>The button a message box is closed with.</summary>
     Protected answer As DialogResult = DialogResult.OK
+    ''' <summary>What to do with a modal dialog, by form name, when it shows.</summary>
+    Protected ReadOnly onOpen As New Dictionary(Of String, Action(Of Form))
     Private WithEvents boxTimer As New Timer With {.Interval = 50}
 
     Protected Sub New()
@@ -28,6 +30,12 @@ Public MustInherit Class Harness
 
     Private Sub boxTimer_Tick(sender As Object, e As EventArgs) Handles boxTimer.Tick
         For Each f As Form In Application.OpenForms
+            If onOpen.ContainsKey(f.Name) And f.Visible Then
+                Dim act = onOpen(f.Name)
+                onOpen.Remove(f.Name)
+                act(f)
+                Exit For
+            End If
             If f.GetType().Name.Contains("MessageBox") Then
                 Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                 boxes.Add(f.Text & ": " & If(text Is Nothing, "", CStr(text.GetValue(f))))
