@@ -95,7 +95,7 @@ Public Module DeviceMode
                 showSetModusExDialog(parent, xsize, ysize, resize, False)
             Else
                 dlgSetmodus = New frmSetModus
-                dlgSetmodus.fillDeviceMode(mi.devadr(0), 0, mi)
+                dlgSetmodus.fillDeviceMode(0, mi.devadr(0), mi)
                 showSetModusDialog(parent, xsize, ysize, resize, False)
             End If
         Else
@@ -281,6 +281,8 @@ Public Module DeviceMode
 
 
     Public Sub SocketSendLCDInit(ByRef init As String)
+        Dim ret As Object = irt.SetStartupText(init)
+        If Not IsNothing(ret) Then FenmeTixError(ret)
     End Sub
 
 End Module

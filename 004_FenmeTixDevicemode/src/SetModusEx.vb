@@ -600,6 +600,23 @@ OKX:
         End If
     End Sub
 
+    ''' <summary>
+    ''' Creates a fresh dialog for device dev on bus bus of a server's status. The tab tag packs
+    ''' them as dev + bus * 256, which the mode command and the analog reads take as the address.
+    ''' The server sends no system or WLAN parameters, so those groups start disabled; the WLAN
+    ''' controls are enabled for a device with WLAN, so that a scan can fill them.
+    ''' </summary>
+    Public Sub FillModusDialogEx(ByRef info As MODEINFO, ByVal dev As Integer, ByVal bus As Integer)
+        Dim stat As MODELINEEX = info.stat(dev, bus)
+
+        dlgSetmodusEx = New frmSetModusEx
+        dlgSetmodusEx.tabMode.Tag = dev + bus * 256
+        FillSetModusEx(stat)
+        EnableIP(False)
+        EnableSysparm(False, stat.version)
+        EnableWLAN((stat.features3 And Capabilities.FN3_WLAN) <> 0)
+    End Sub
+
     Public Sub EnableWLAN(ByVal en As Boolean)
         dlgSetmodusEx.cmbSSID.Enabled = en
         dlgSetmodusEx.cmdScan.Enabled = en
@@ -1514,7 +1531,7 @@ OKX:
             dlgSetmodusEx.chkStateExternal.CheckState = (stat.extended_mode_ex(5) And &H80S) / &H80S
         End If
 
-        My.Forms.frmSetModusEx.chkstate_test()
+        dlgSetmodusEx.chkstate_test()
 
         ' Must follow the settings rebuild and the cmbIO, IR input and IR output setup. Whenever
         ' the matching slot has a nonzero baud code, it appends "RS232 Port" to those combos,

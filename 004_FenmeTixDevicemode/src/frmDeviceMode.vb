@@ -47,7 +47,7 @@ Friend Class frmDeviceMode
         dlgDevmode = Nothing
     End Sub
     Private Sub frmDeviceMode_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
-        Localize.InitTranslation()
+        Localize.InitTranslation(Nothing)
         Localize.TranslateForm(Name)
     End Sub
 

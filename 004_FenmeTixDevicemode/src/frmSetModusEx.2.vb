@@ -124,7 +124,7 @@ Partial Friend Class frmSetModusEx
         End If
     End Sub
 
-    Public Sub chkRCMM_CheckStateChanged(ByVal eventSender As Object, ByVal eventArgs As EventArgs)
+    Public Sub chkRCMM_CheckStateChanged(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles chkRCMM.CheckStateChanged
         If chkRCMM.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
             chkForceRCMM.Enabled = True
             chkRCMMToggle.Enabled = True
@@ -219,7 +219,7 @@ Partial Friend Class frmSetModusEx
         chkstate_test()
     End Sub
 
-    Private Sub cmdStartup_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub cmdStartup_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdStartup.Click
         frmStartupText.ShowDialog()
     End Sub
 

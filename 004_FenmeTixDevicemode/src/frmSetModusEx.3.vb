@@ -91,8 +91,8 @@ Partial Friend Class frmSetModusEx
             End If
         End If
         For GI = 0 To 7
-            ' Bit 6 of Modus2 is not taken from chkMode. It comes only from chkExt(6) below.
-            If Not GI = 6 Then Modus2 = Modus2 Or IIf(getCheckbox("chkMode", GI).CheckState, 2 ^ GI, 0)
+            ' Bit 6 of MModus2 is not taken from chkMode. It comes from the cmbIO and cmbSBUS choice below.
+            If Not GI = 6 Then MModus2 = MModus2 Or IIf(getCheckbox("chkMode", GI).CheckState, 2 ^ GI, 0)
         Next GI
         For GI = 0 To 1
             If getCheckbox("chkExt", GI).Enabled Then Modus2 = Modus2 Or IIf(getCheckbox("chkExt", GI).CheckState, 2 ^ GI, 0)

@@ -578,6 +578,17 @@ namespace FenmeTix.NET
 			return Send(c);
 		}
 
+		/// <summary>
+		/// LCDINIT: the text the display shows at start, its lines separated by LF.
+		/// </summary>
+		public NETWORKSTATUS SetStartupText(string text)
+		{
+			LcdCommand c = new LcdCommand(FenmeTixCommand.LCDINIT);
+			byte[] t = Encoding.ASCII.GetBytes(text);
+			Array.Copy(t, c.framebuffer, Math.Min(t.Length, c.framebuffer.Length));
+			return Send(c);
+		}
+
 		public NETWORKLCDSTAT GetLCDInfo()
 		{
 			byte[] r = Ask(Request(FenmeTixCommand.LCDSTATUS, "", "", 0, 0), STATUS_LCDINFO) as byte[];

@@ -47,8 +47,15 @@ namespace FenmeTix.Stubs
 		readonly List<Client> clients = new List<Client>();
 		TcpListener listener;
 
-		/// <summary>The status record of the device, laid out as NETWORKMODEEX3 reads it.</summary>
-		public readonly byte[] Device = new byte[RecordSize];
+		/// <summary>The status records of the devices, bus * 16 + unit, laid out as NETWORKMODEEX3
+		/// reads them; the emulated device is at bus 0, unit 0, and "device bus unit" lines of
+		/// data.txt add copies of it.</summary>
+		public readonly byte[][] Devices = new byte[128][];
+
+		public byte[] Device
+		{
+			get { return Devices[0]; }
+		}
 		public byte[] SysParam, WlanParam, AnalogLevel;
 		public readonly byte[] Lcd = new byte[160];
 		public readonly byte[] LcdGlyphs = new byte[160];
@@ -67,12 +74,14 @@ namespace FenmeTix.Stubs
 		public FenmeTixServer(string dataDir)
 		{
 			this.dataDir = dataDir;
+			Devices[0] = new byte[RecordSize];
 			foreach (string raw in File.ReadAllLines(Path.Combine(dataDir, "data.txt")))
 			{
 				string[] f = raw.Split(new[] { ' ', '\t' }, StringSplitOptions.RemoveEmptyEntries);
 				if (f.Length < 2 || f[0].StartsWith("#")) continue;
 				switch (f[0])
 				{
+					case "device": AddDevice(int.Parse(f[1]), int.Parse(f[2])); break;
 					case "command": AddCommand(f[1], f.Length > 2 ? f[2] : null, f.Length > 3 ? string.Join(" ", f.Skip(3)) : ""); break;
 					case "ssid": ssids.Add(f.Skip(1).ToArray()); break;
 					case "analog": analogModes[int.Parse(f[1])] = byte.Parse(f[2]); analogValues[int.Parse(f[1])] = short.Parse(f[3]); break;
@@ -81,17 +90,23 @@ namespace FenmeTix.Stubs
 			}
 			// The device: a LAN controller, firmware new enough for the extended mode dialog, with
 			// the translator, IRDB, HTML, analog and OneWire features.
-			Put(Device, 0, 0xFFFF, 2);
 			Device[4] = 0x03;
 			Put(Device, 12, Capabilities.FN_IR | Capabilities.FN_SER | Capabilities.FN_TRANSL | Capabilities.FN_LAN | Capabilities.FN_IRDB | Capabilities.FN_HTML, 4);
 			Put(Device, 16, Capabilities.FN2_ONEWIRE | Capabilities.FN2_STATEIO_ANALOG, 4);
-			Put(Device, 20, Capabilities.FN3_ANALOG_LEVEL | Capabilities.FN3_WLAN, 4);
+			Put(Device, 20, Capabilities.FN3_ANALOG_LEVEL | Capabilities.FN3_WLAN | 2, 4);   // 38 kHz receiver
+			Device[28] = 0x02;                                                                 // which is used
 			Put(Device, 24, Capabilities.FN4_DEVICETYPE_LAN_3, 4);
-			PutText(Device, 74, "V6.05.10", 8);
+			PutText(Device, 74, "D6.05.10", 8);                                                // D: with a display
 			PutField(Device, 284, "LAN 1.0.3", 10);
 		}
 
 		// ---- state helpers
+
+		/// <summary>Another device like the first one, at bus and unit.</summary>
+		public void AddDevice(int bus, int unit)
+		{
+			Devices[bus * 16 + unit] = Devices[0];
+		}
 
 		List<string[]> Commands(string remote)
 		{
@@ -255,7 +270,8 @@ namespace FenmeTix.Stubs
 		{
 			switch (netcommand)
 			{
-				case FenmeTixCommand.LCD: return 214;
+				case FenmeTixCommand.LCD:
+				case FenmeTixCommand.LCDINIT: return 214;
 				case FenmeTixCommand.STORETRANS: return 136;
 				case FenmeTixCommand.STOREIRDB: return 392;
 				case FenmeTixCommand.SETSTATEX2: return 238;
@@ -399,32 +415,28 @@ namespace FenmeTix.Stubs
 				case FenmeTixCommand.STATUSEX3_SHORT:
 					{
 						byte[] p = new byte[12 + 128 * RecordSize];
-						p[3] = 1;                          // one bus, its device at address 0
-						Device.CopyTo(p, 12);
+						for (int i = 0; i < 128; i++)
+						{
+							if (Devices[i] == null) continue;
+							p[3] = (byte)Math.Max(p[3], i / 16 + 1);   // buses
+							Devices[i].CopyTo(p, 12 + i * RecordSize);
+						}
 						Reply(c, FenmeTixCommand.STATUS_DEVICEMODEEX3, p);
 						break;
 					}
 				case FenmeTixCommand.SETSTATEX3:
 				case FenmeTixCommand.SETSTATEX2:
-					if ((adress & 0xFF) != 0 || (adress >> 8) != 0) { Status(c, 3, 1, "No device at " + (adress >> 8) + "." + (adress & 0xFF)); break; }
-					Device[4] = mode;
-					Array.Copy(q, 212, Device, 0, 4);          // target mask
-					Device[5] = q[216];
-					Device[6] = q[217];
-					Array.Copy(q, 224, Device, 28, 8);         // extended mode bytes
-					PutField(Device, 84, GetText(q, 12, 80), 80);
-					PutField(Device, 164, GetText(q, 92, 20), 20);
-					PutField(Device, 184, GetText(q, 112, 80), 80);
-					PutField(Device, 264, GetText(q, 192, 20), 20);
-					if (q[0] == FenmeTixCommand.SETSTATEX3)
 					{
-						Array.Copy(q, 232, Device, 36, 8);     // extended mode 2 bytes
-						Array.Copy(q, 240, Device, 44, 14);    // status inputs
-						Array.Copy(q, 254, Device, 58, 16);    // RS232 modes
+						// The address is unit + bus * 256; unit 0x2A sets every unit of the bus.
+						int bus = (int)(adress >> 8) & 7, unit = (int)(adress & 0xFF);
+						bool all = unit == 0x2A;
+						if (!all && (unit > 15 || Devices[bus * 16 + unit] == null)) { Status(c, 3, 1, "No device at " + bus + "." + unit); break; }
+						for (int u = 0; u < 16; u++)
+							if (Devices[bus * 16 + u] != null && (all || u == unit)) SetMode(Devices[bus * 16 + u] = (byte[])Devices[bus * 16 + u].Clone(), q);
+						Print("SETMODE device=" + bus + "." + (all ? "all" : unit.ToString()) + " mode=0x" + mode.ToString("X2") + " ext=0x" + q[216].ToString("X2") + " ext2=0x" + q[217].ToString("X2"));
+						Ok(c);
+						break;
 					}
-					Print("SETMODE device=" + (adress & 0xFF) + " mode=0x" + mode.ToString("X2") + " ext=0x" + q[216].ToString("X2") + " ext2=0x" + q[217].ToString("X2"));
-					Ok(c);
-					break;
 				case FenmeTixCommand.WRITE_SYSPARAM:
 					SysParam = q;
 					Print("SYSPARAM " + q.Length + " bytes");
@@ -478,8 +490,8 @@ namespace FenmeTix.Stubs
 					Ok(c);
 					break;
 				case FenmeTixCommand.LCDINIT:
-					StartupText = remote;
-					Print("LCDINIT text=" + remote);
+					StartupText = GetText(q, 14, 160);
+					Print("LCDINIT text=" + StartupText.Replace("\n", "|"));
 					Ok(c);
 					break;
 				case FenmeTixCommand.LCDSTATUS:
@@ -575,6 +587,25 @@ namespace FenmeTix.Stubs
 					Ok(c);
 					break;
 			}
+		}
+
+		/// <summary>Takes the settings of a mode command (MODECOMMANDEX, or MODECOMMANDEX3 with the
+		/// second extended mode, status inputs and RS232 modes) into a status record.</summary>
+		static void SetMode(byte[] d, byte[] q)
+		{
+			d[4] = q[1];
+			Array.Copy(q, 212, d, 0, 4);          // target mask
+			d[5] = q[216];
+			d[6] = q[217];
+			Array.Copy(q, 224, d, 28, 8);         // extended mode bytes
+			PutField(d, 84, GetText(q, 12, 80), 80);
+			PutField(d, 164, GetText(q, 92, 20), 20);
+			PutField(d, 184, GetText(q, 112, 80), 80);
+			PutField(d, 264, GetText(q, 192, 20), 20);
+			if (q[0] != FenmeTixCommand.SETSTATEX3) return;
+			Array.Copy(q, 232, d, 36, 8);         // extended mode 2 bytes
+			Array.Copy(q, 240, d, 44, 14);        // status inputs
+			Array.Copy(q, 254, d, 58, 16);        // RS232 modes
 		}
 
 		IEnumerable<FileInfo> HtmlPages()
@@ -696,7 +727,7 @@ namespace FenmeTix.Stubs
 			return d.Exists ? d.GetFiles().OrderBy(f => f.Name).ToArray() : new FileInfo[0];
 		}
 
-		/// <summary>The version in a firmware file name "Device_V6.10.05.fw".</summary>
+		/// <summary>The version in a firmware file name "Device_D6.10.05.fw".</summary>
 		static string FirmwareVersion(string file)
 		{
 			string n = Path.GetFileNameWithoutExtension(file);
@@ -712,7 +743,7 @@ namespace FenmeTix.Stubs
 			{
 				int o = 8 + i * FIRMWARELINE.size;
 				string v = FirmwareVersion(files[offset + i].Name);
-				Put(p, o, string.CompareOrdinal(v, Version) > 0 ? 1 : 16, 4);   // valid, or same/older
+				Put(p, o, string.CompareOrdinal(v.Substring(1), Version.Substring(1)) > 0 ? 1 : 16, 4);   // valid, or same/older
 				PutText(p, o + 8, files[offset + i].Name, 35);
 				PutText(p, o + 43, "FenmeTix LAN Controller", 25);
 				PutText(p, o + 68, v, 10);

@@ -60,7 +60,7 @@ namespace FenmeTix.NET.Tests
 		{
 			MODEINFO before = Assert.IsType<MODEINFO>(irt.GetDeviceModeEx3());
 			Assert.Equal(1, before.count);
-			Assert.Equal("V6.05.10", before.stat[0, 0].version);
+			Assert.Equal("D6.05.10", before.stat[0, 0].version);
 			Assert.NotEqual(0u, before.stat[0, 0].features & Capabilities.FN_IRDB);
 
 			byte[] ext = { 1, 2, 0, 0, 0, 0, 0, 0 };

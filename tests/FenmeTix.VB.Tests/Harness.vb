@@ -19,6 +19,7 @@ Public MustInherit Class Harness
     Protected answer As DialogResult = DialogResult.OK
     ''' <summary>What to do with a modal dialog, by form name, when it shows.</summary>
     Protected ReadOnly onOpen As New Dictionary(Of String, Action(Of Form))
+    Private ReadOnly seen As New HashSet(Of Form)
     Private WithEvents boxTimer As New Timer With {.Interval = 50}
 
     Protected Sub New()
@@ -30,10 +31,12 @@ Public MustInherit Class Harness
 
     Private Sub boxTimer_Tick(sender As Object, e As EventArgs) Handles boxTimer.Tick
         For Each f As Form In Application.OpenForms
-            If onOpen.ContainsKey(f.Name) And f.Visible Then
+            ' A dialog is handled on the tick after the one that saw it, when its Load is done.
+            If onOpen.ContainsKey(f.Name) And f.Visible And Not seen.Add(f) Then
                 Dim act = onOpen(f.Name)
                 onOpen.Remove(f.Name)
-                act(f)
+                ' Posted, so that this tick ends and can answer the boxes the action brings up.
+                f.BeginInvoke(act, f)
                 Exit For
             End If
             If f.GetType().Name.Contains("MessageBox") Then
@@ -58,8 +61,15 @@ Public MustInherit Class Harness
         Return CType(f.Controls.Find(name, True)(0), T)
     End Function
 
+    ''' <summary>Clicks a button, bringing its tab page to the front first as a user would.</summary>
     Protected Shared Sub Click(f As Control, name As String)
-        Ctl(Of Button)(f, name).PerformClick()
+        Dim b = Ctl(Of Button)(f, name)
+        Dim p = b.Parent
+        While p IsNot Nothing
+            If TypeOf p Is TabPage Then CType(p.Parent, TabControl).SelectedTab = CType(p, TabPage)
+            p = p.Parent
+        End While
+        b.PerformClick()
         Application.DoEvents()
     End Sub
 

@@ -1,0 +1,80 @@
+Imports FenmeTix.NET
+Imports FenmeTix.Devicemode
+
+''' <summary>
+''' 004's device mode editor, opened with DeviceModeShow, against the server stand-in.
+''' </summary>
+Public Class DevicemodeTests
+    Inherits Harness
+
+    Private Function ShowEditor() As Form
+        DeviceMode.DeviceModeShow(irt, Nothing, 0, 0, False)
+        Return OpenForm("frmSetModusEx")
+    End Function
+
+    <Fact>
+    Public Sub SettingAModeReachesTheDevice()
+        Dim f = ShowEditor()
+        Ctl(Of CheckBox)(f, "_chkMode_0").Checked = False
+        Ctl(Of CheckBox)(f, "_chkMode_1").Checked = True
+        Click(f, "cmdSet")
+        Assert.Empty(boxes)
+        Assert.Contains(server.Log, Function(l) l.StartsWith("SETMODE device=0.0 mode=0x02"))
+        Assert.Equal(2, server.Device(4))
+        Dim again = CType(irt.GetDeviceModeEx3(), MODEINFO).stat(0, 0)
+        Assert.Equal(2, again.device_mode)
+    End Sub
+
+    <Fact>
+    Public Sub OldFirmwareGetsTheOldDialog()
+        Text.Encoding.ASCII.GetBytes("D5.11.02").CopyTo(server.Device, 74)
+        DeviceMode.DeviceModeShow(irt, Nothing, 0, 0, False)
+        Dim f = OpenForm("frmSetModus")
+        Click(f, "cmdSet")
+        Assert.Contains(server.Log, Function(l) l.StartsWith("SETMODE device=0.0 mode=0x03"))
+        Assert.Throws(Of InvalidOperationException)(Function() OpenForm("frmSetModusEx"))
+    End Sub
+
+    <Fact>
+    Public Sub FirmwareIsListedAndFlashed()
+        Dim f = ShowEditor()
+        Dim listed As String() = Nothing
+        onOpen("frmFirmwareUpdate") = Sub(fw)
+                                          Dim files = Ctl(Of ListView)(fw, "lstFiles")
+                                          listed = files.Items.Cast(Of ListViewItem).Select(Function(i) i.Text & " " & i.ImageIndex).ToArray()
+                                          files.Items(2).Selected = True
+                                          Click(fw, "cmdUpdate")
+                                      End Sub
+        Click(f, "cmdFirmware")
+        Assert.Equal({"FenmeTixLAN_D5.11.02.fw 7", "FenmeTixLAN_D6.01.00.fw 7", "FenmeTixLAN_D6.10.05.fw 0"}, listed)
+        Assert.Equal({"FenmeTix Info: Result: [0 - 4] Firmware update OK: D6.10.05"}, boxes)
+        Assert.Equal("D6.10.05", Text.Encoding.ASCII.GetString(server.Device, 74, 8))
+    End Sub
+
+    <Fact>
+    Public Sub StartupTextIsSent()
+        Dim f = ShowEditor()
+        onOpen("frmStartupText") = Sub(st)
+                                       Ctl(Of TextBox)(st, "_txtInit_0").Text = "FenmeTix  "
+                                       Ctl(Of TextBox)(st, "_txtInit_1").Text = "Wohnzimmer"
+                                       Click(st, "cmdSet")
+                                   End Sub
+        Click(f, "cmdStartup")
+        Assert.Equal("FenmeTix" & vbLf & "Wohnzimmer", server.StartupText)
+    End Sub
+
+    <Fact>
+    Public Sub SeveralDevicesAreChosenFromTheTree()
+        server.AddDevice(1, 3)
+        DeviceMode.DeviceModeShow(irt, Nothing, 0, 0, False)
+        Dim tree = OpenForm("frmDeviceMode")
+        Dim nodes = Ctl(Of TreeView)(tree, "tvwStat")
+        nodes.SelectedNode = nodes.Nodes.Find("D1.3", True)(0)
+        Click(tree, "cmdSet")
+        Dim f = OpenForm("frmSetModusEx")
+        Ctl(Of CheckBox)(f, "_chkMode_0").Checked = False
+        Click(f, "cmdSet")
+        Assert.Contains(server.Log, Function(l) l.StartsWith("SETMODE device=1.3 mode=0x02"))
+        Assert.Equal(3, server.Device(4))
+    End Sub
+End Class
