@@ -61,7 +61,7 @@ Friend Class frmTranslator
          End If
 
          If result.GetType.Name = "NETWORKSTATUS" Then
-            Utility.FenmeTixError(CType(result, NETWORKSTATUS))
+            FenmeTix.Utility.Utility.FenmeTixError(CType(result, NETWORKSTATUS))
             Return
          End If
 
@@ -200,11 +200,11 @@ Friend Class frmTranslator
       ' build a new form.
       Dim pform As Form = CType(Me.Parent, Form)
       Me.Dispose()
-      If Utility.size_parent <> Point.Empty Then
-         pform.Size = CType(Utility.size_parent, Drawing.Size)
-         pform.Text = Utility.caption_parent
+      If FenmeTix.Utility.Utility.size_parent <> Point.Empty Then
+         pform.Size = CType(FenmeTix.Utility.Utility.size_parent, Drawing.Size)
+         pform.Text = FenmeTix.Utility.Utility.caption_parent
       End If
-      Utility.size_parent = Point.Empty
+      FenmeTix.Utility.Utility.size_parent = Point.Empty
       dlgTranslator = Nothing
    End Sub
 
@@ -305,7 +305,7 @@ Friend Class frmTranslator
       ' 50 and wraps so it keeps moving.
       For s = 0 To 60 * 4
 
-         did_something = Utility.irt.getSocket.Poll(250000, Net.Sockets.SelectMode.SelectRead)
+         did_something = Utility.irt.getSocket.Poll(250000, System.Net.Sockets.SelectMode.SelectRead)
 
          dlg.pgbFlash.PerformStep()
          If dlg.pgbFlash.Value = dlg.pgbFlash.Maximum Then dlg.pgbFlash.Value = dlg.pgbFlash.Minimum
@@ -331,7 +331,7 @@ Friend Class frmTranslator
       If result.GetType.Name = "NETWORKSTATUS" Then
          dlg.Dispose()
          Application.DoEvents()
-         Utility.FenmeTixError(CType(result, NETWORKSTATUS))
+         FenmeTix.Utility.Utility.FenmeTixError(CType(result, NETWORKSTATUS))
          Return
       End If
 
@@ -355,7 +355,7 @@ Friend Class frmTranslator
 
 
       If result.GetType.Name = "NETWORKSTATUS" Then
-         Utility.FenmeTixError(CType(result, NETWORKSTATUS))
+         FenmeTix.Utility.Utility.FenmeTixError(CType(result, NETWORKSTATUS))
          dlg.Dispose()
          Return
       End If
@@ -393,7 +393,7 @@ Friend Class frmTranslator
 
       Dim retval As NETWORKSTATUS = irt.SaveTranslation(txtName.Text, CUInt(intTransSavemode))
       If Not IsNothing(retval) Then
-         Utility.FenmeTixError(retval)
+         FenmeTix.Utility.Utility.FenmeTixError(retval)
       End If
 
    End Sub
@@ -753,7 +753,7 @@ Friend Class frmTranslator
       If IsNothing(reclist) Then Return
 
       If reclist.GetType.Name = "NETWORKSTATUS" Then
-         Utility.FenmeTixError(CType(reclist, NETWORKSTATUS))
+         FenmeTix.Utility.Utility.FenmeTixError(CType(reclist, NETWORKSTATUS))
          Return
       End If
 
@@ -785,6 +785,20 @@ Friend Class frmTranslator
 
    Private Sub txtName_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtName.SelectedIndexChanged
 
+   End Sub
+
+   ''' <summary>
+   ''' Remembers the item under the pointer and a drag-sized box around the press point;
+   ''' MouseMove starts dragging it once the pointer leaves the box.
+   ''' </summary>
+   Private Sub lvwCommands_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+      dragItem = lvwCommands.GetItemAt(e.X, e.Y)
+      If IsNothing(dragItem) Then
+         dragBoxFromMouseDown = Rectangle.Empty
+      Else
+         Dim dragSize As Size = SystemInformation.DragSize
+         dragBoxFromMouseDown = New Rectangle(New Point(e.X - (dragSize.Width \ 2), e.Y - (dragSize.Height \ 2)), dragSize)
+      End If
    End Sub
 
 	Private Sub lvwCommands_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lvwCommands.MouseUp
