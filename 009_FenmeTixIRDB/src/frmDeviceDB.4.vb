@@ -281,17 +281,17 @@ Partial Class frmDeviceDB
 		' True means the upload stopped at &HFFFF, so nothing is saved.
 		If IRDBSaveLoop() Then Exit Sub
 		Do
-            netstat = irt.SaveIRDB(txtName.Text)
+            netstat = irt.SaveIRDB(txtName.Text, txtName.Tag)
 			If Not IsNothing(netstat) Then
-				' Status 35 means the name already exists. After OK, Tag 2 is set and SaveIRDB
-				' runs again; the loop only ends when SaveIRDB returns Nothing.
+				' Status 35 means the name already exists. After OK, Tag 2 (overwrite) is set and
+				' SaveIRDB runs again; Cancel leaves without saving.
 				If (netstat.netstatus = 35) Then
                     ' Style 33 is OK/Cancel with a question icon.
                     If MsgBox(Localize.getTranslation("frmRemote.Overwrite1", "Datei existiert bereits. Überschreiben?"), 33, Localize.getTranslation("frmRemote.Overwrite2", "Datei überschreiben ...")) = MsgBoxResult.Ok Then
 						txtName.Tag = CByte(2)
 					Else
 						txtName.Tag = CByte(1)
-						netstat.netstatus = 0
+						Exit Sub
 					End If
 				Else
 					FenmeTixError(netstat)

@@ -181,7 +181,7 @@ Partial Friend Class frmIRDBAction
 
         ' If the device offers neither aux outputs nor binary payloads, only target 0 remains. It
         ' is forced to the default route with its address and port locked.
-        If Not frmDeviceDB.cmbAux.Enabled And Not frmDeviceDB.chkBinary.Enabled Then
+        If Not dbDialog.cmbAux.Enabled And Not dbDialog.chkBinary.Enabled Then
             tabMode.Visible = False
             getCheckbox("chkDefault", 0).Enabled = False
             getCheckbox("chkDefault", 0).CheckState = CheckState.Checked
@@ -197,7 +197,7 @@ Partial Friend Class frmIRDBAction
         End If
 
         ' Without LAN, only the first three target tabs stay.
-        If Not frmDeviceDB.chkLAN.Enabled Then
+        If Not dbDialog.chkLAN.Enabled Then
             tabMode.TabPages.Remove(tabMode8)
             tabMode.TabPages.Remove(tabMode7)
             tabMode.TabPages.Remove(tabMode6)
@@ -208,7 +208,7 @@ Partial Friend Class frmIRDBAction
 
         ' With binary payloads but no aux outputs, targets 0 and 1 are forced to default with UDP
         ' off and aux 0.
-        If Not frmDeviceDB.cmbAux.Enabled And frmDeviceDB.chkBinary.Enabled Then
+        If Not dbDialog.cmbAux.Enabled And dbDialog.chkBinary.Enabled Then
             tabMode.TabPages.Remove(tabMode3)
             getCheckbox("chkEZ", 0).Enabled = False
             getControl("lblPort", 0).Enabled = False
@@ -243,7 +243,7 @@ Partial Friend Class frmIRDBAction
             getCheckbox("chkUDP", 1).CheckState = CheckState.Unchecked
         End If
 
-        If Not frmDeviceDB.chkRelay.Enabled Then
+        If Not dbDialog.chkRelay.Enabled Then
             getRadiobutton("optRelais", 5).Enabled = False
         End If
 
@@ -417,7 +417,7 @@ Partial Friend Class frmIRDBAction
 
             ' The target fields are unlocked only when the device offers aux outputs. Otherwise
             ' they stay as Load left them.
-            If frmDeviceDB.cmbAux.Enabled Then
+            If dbDialog.cmbAux.Enabled Then
                 getCheckbox("chkDefault", Index).Enabled = True
                 getCombobox("cmbAux", Index).Enabled = True
                 getCheckbox("chkUDP", Index).Enabled = True

@@ -95,9 +95,9 @@ namespace FenmeTix.Stubs
 			Put(Device, 16, Capabilities.FN2_ONEWIRE | Capabilities.FN2_STATEIO_ANALOG, 4);
 			Put(Device, 20, Capabilities.FN3_ANALOG_LEVEL | Capabilities.FN3_WLAN | 2, 4);   // 38 kHz receiver
 			Device[28] = 0x02;                                                                 // which is used
-			Put(Device, 24, Capabilities.FN4_DEVICETYPE_LAN_3, 4);
+			Put(Device, 24, Capabilities.FN4_DEVICETYPE_LAN_2_3, 4);
 			PutText(Device, 74, "D6.05.10", 8);                                                // D: with a display
-			PutField(Device, 284, "LAN 1.0.3", 10);
+			PutField(Device, 284, "L3.01.05", 10);
 		}
 
 		// ---- state helpers

@@ -73,6 +73,16 @@ Public MustInherit Class Harness
         Application.DoEvents()
     End Sub
 
+    ''' <summary>A right click in the middle of a tree node.</summary>
+    Protected Shared Sub RightClick(tree As TreeView, node As TreeNode)
+        node.EnsureVisible()
+        Application.DoEvents()
+        Dim at = node.Bounds
+        Dim onMouseClick = GetType(Control).GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        onMouseClick.Invoke(tree, {New MouseEventArgs(MouseButtons.Right, 1, at.X + at.Width \ 2, at.Y + at.Height \ 2, 0)})
+        Application.DoEvents()
+    End Sub
+
     ''' <summary>Lets the message loop run for a while (timers, modal boxes).</summary>
     Protected Shared Sub Pump(ms As Integer)
         Dim t = Date.Now.AddMilliseconds(ms)
