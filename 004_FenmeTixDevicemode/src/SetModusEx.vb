@@ -551,16 +551,17 @@ OKX:
     ''' Creates a fresh dialog on every call. FillSetModusEx and FillStatusInfo append combo items
     ''' without clearing them, so they rely on starting from new controls.
     ''' </summary>
-    Public Sub FillModusDialogEx(ByRef mlex As MODELINEEX, ByVal sysb As SYSPARMSTATUSBUFFER, ByVal wlb As WLANSTATUSBUFFER)
+    Public Sub FillModusDialogEx(ByRef mlex As MODELINEEX, ByVal sysb As SYSPARMSTATUSBUFFER, ByVal wlb As WLANSTATUSBUFFER, Optional ByVal adr As Integer = 0)
         Dim j As Integer
         Dim intTemp As Integer
         Dim arrPower() As Byte
         Dim HWI As HARDWAREINFO
 
         dlgSetmodusEx = New frmSetModusEx
-        ' A tab tag of 0 makes the "(Tag And &HFF) = 0" test in RS232Ports true and passes 0 as
-        ' the first argument of getAnalogInput.
-        dlgSetmodusEx.tabMode.Tag = 0
+        ' The tab tag is the device's address, unit + bus * 256 (0 on USB). A unit of 0 makes the
+        ' "(Tag And &HFF) = 0" test in RS232Ports true, and the bus is the first argument of
+        ' getAnalogInput.
+        dlgSetmodusEx.tabMode.Tag = adr
         FillSetModusEx(mlex)
 
         ' All three groups start disabled and are enabled only for the status buffers that were
@@ -601,20 +602,18 @@ OKX:
     End Sub
 
     ''' <summary>
-    ''' Creates a fresh dialog for device dev on bus bus of a server's status. The tab tag packs
-    ''' them as dev + bus * 256, which the mode command and the analog reads take as the address.
-    ''' The server sends no system or WLAN parameters, so those groups start disabled; the WLAN
-    ''' controls are enabled for a device with WLAN, so that a scan can fill them.
+    ''' Opens the dialog for device dev on bus bus of a server's status, addressed as dev + bus *
+    ''' 256. A LAN device's system parameters and a WLAN device's WLAN parameters are read from
+    ''' the server first; a group whose read fails stays disabled.
     ''' </summary>
     Public Sub FillModusDialogEx(ByRef info As MODEINFO, ByVal dev As Integer, ByVal bus As Integer)
         Dim stat As MODELINEEX = info.stat(dev, bus)
+        Dim sysb As Object = Nothing
+        Dim wlb As Object = Nothing
 
-        dlgSetmodusEx = New frmSetModusEx
-        dlgSetmodusEx.tabMode.Tag = dev + bus * 256
-        FillSetModusEx(stat)
-        EnableIP(False)
-        EnableSysparm(False, stat.version)
-        EnableWLAN((stat.features3 And Capabilities.FN3_WLAN) <> 0)
+        If stat.features And Capabilities.FN_LAN Then sysb = irt.getSysParameter(CUInt(dev + bus * 256))
+        If stat.features3 And Capabilities.FN3_WLAN Then wlb = irt.getWLANParameter(CUInt(dev + bus * 256))
+        FillModusDialogEx(stat, TryCast(sysb, SYSPARMSTATUSBUFFER), TryCast(wlb, WLANSTATUSBUFFER), dev + bus * 256)
     End Sub
 
     Public Sub EnableWLAN(ByVal en As Boolean)

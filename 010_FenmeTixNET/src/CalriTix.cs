@@ -272,6 +272,24 @@ namespace FenmeTix.NET
 		}
 
 		/// <summary>
+		/// The system parameters (READ_SYSPARAM) of the device at adress (unit + bus * 256).
+		/// </summary>
+		public object getSysParameter(uint adress)
+		{
+			object r = Ask(Request(FenmeTixCommand.READ_SYSPARAM, "", "", adress, 0), FenmeTixCommand.STATUS_SYSPARAMETER);
+			return r is byte[] ? new SYSPARMSTATUSBUFFER((byte[])r) : r;
+		}
+
+		/// <summary>
+		/// The WLAN parameters (WLANPARAM) of the device at adress.
+		/// </summary>
+		public object getWLANParameter(uint adress)
+		{
+			object r = Ask(Request(FenmeTixCommand.WLANPARAM, "", "", adress, 0), FenmeTixCommand.STATUS_WLANPARAMETER);
+			return r is byte[] ? new WLANSTATUSBUFFER((byte[])r) : r;
+		}
+
+		/// <summary>
 		/// All pages of the firmware list of a bus (the bus travels in the mode byte).
 		/// </summary>
 		public object GetFirmwareFiles(int bus)

@@ -447,6 +447,27 @@ namespace FenmeTix.Stubs
 					Print("WLAN ssid=" + GetText(q, 100, 32) + " ip=" + q[19] + "." + q[20] + "." + q[21] + "." + q[22]);
 					Ok(c);
 					break;
+				case FenmeTixCommand.READ_SYSPARAM:
+					{
+						// SYSPARMSTATUSBUFFER is laid out as the parameters of SYSPARAMCOMMAND.
+						byte[] p = new byte[195];
+						if (SysParam != null) Array.Copy(SysParam, 12, p, 0, p.Length);
+						Reply(c, FenmeTixCommand.STATUS_SYSPARAMETER, p);
+						break;
+					}
+				case FenmeTixCommand.WLANPARAM:
+					{
+						// WLANSTATUSBUFFER: the settings of WLANCONFIGCOMMAND from its address field on,
+						// then the connection (not connected), the time zone, MAC and interface.
+						byte[] p = new byte[128];
+						if (WlanParam != null)
+						{
+							Array.Copy(WlanParam, 19, p, 0, 118);
+							p[120] = WlanParam[139];
+						}
+						Reply(c, FenmeTixCommand.STATUS_WLANPARAMETER, p);
+						break;
+					}
 				case FenmeTixCommand.SSIDLIST:
 					{
 						byte[] p = Page(0, ssids.Count, ssids.Count, 0);
