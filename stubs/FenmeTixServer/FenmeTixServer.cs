@@ -196,6 +196,7 @@ namespace FenmeTix.Stubs
 				{
 					Client c = new Client { Socket = listener.AcceptSocket() };
 					lock (clients) clients.Add(c);
+					Print("CONNECT " + c.Socket.RemoteEndPoint);
 					new Thread(() => Serve(c)) { IsBackground = true }.Start();
 				}
 			}
