@@ -12,7 +12,7 @@ Public MustInherit Class Harness
     Implements IDisposable
 
     Protected ReadOnly server As New FenmeTixServer(AppDomain.CurrentDomain.BaseDirectory)
-    Protected ReadOnly irt As CalriTix
+    Protected ReadOnly irt As FenmeTix.NET.CalriTix
     ''' <summary>Caption and text of each message box shown, in order.</summary>
     Protected ReadOnly boxes As New List(Of String)
     ''' <summary>The button a message box is closed with.</summary>
@@ -25,7 +25,7 @@ Public MustInherit Class Harness
     Protected Sub New()
         ' German keeps the designed texts and opens no translation file.
         Utility.Localize.InitTranslation("de")
-        irt = New CalriTix("localhost", server.Start(0))
+        irt = New FenmeTix.NET.CalriTix("localhost", server.Start(0))
         boxTimer.Start()
     End Sub
 
