@@ -4,11 +4,11 @@ Imports FenmeTix.Devicemode
 Imports FenmeTix.Utility
 
 Public Class frmMain
-    Dim io As USBIO
+    Dim io As DirectIOHandler.USBIO
 
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Localize.InitTranslation(Nothing)
-        io = New USBIO(3)
+        io = New DirectIOHandler.USBIO(3)
         Dim dev() As USB_INFO_NODE = io.GetDeviceList()
         If dev.Length = 0 Then
             MsgBox("No FenmeTix Devices found", MsgBoxStyle.Critical, "FenmeTix")

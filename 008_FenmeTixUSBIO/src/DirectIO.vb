@@ -77,7 +77,11 @@ Public Module DirectIO
     USBTxBuf(3) = adr
     Return SendUSBCommand(USBTxBuf)
   End Function
-  Class USBIO
+End Module
+
+Namespace Global.FenmeTix.DirectIOHandler
+
+  Partial Public Class USBIO
 
 
     Function SendModeCommand(ByVal mc As MODECOMMANDEX3) As NET.NETWORKSTATUS
@@ -172,4 +176,4 @@ Public Module DirectIO
 
   End Class
 
-End Module
+End Namespace

@@ -31,7 +31,7 @@ Public Module FTDICode
     ReDim usbDeviceList(nr - 1)
     Dim ptr As Integer = 0
     For i As Integer = 0 To devList.Length - 1
-      If (Left(devList(i).SerialNumber, 2) <> "MM" And Left(devList(i).SerialNumber, 2) <> "IR" Or (Left(devList(i).Description, 11) <> "FenmeTix USB" And Left(devList(i).Description, 12) <> "FenmeTix WiFi" And Left(devList(i).Description, 18) <> "FenmeTix Micro WiFi") Or (devList(i).ID <> &H403FC60 And devList(i).ID <> &H403FC61) Or Left(devList(i).Description, 13) = "FenmeTix USB A") Then
+      If (Left(devList(i).SerialNumber, 2) <> "MM" And Left(devList(i).SerialNumber, 2) <> "IR" Or (Left(devList(i).Description, 12) <> "FenmeTix USB" And Left(devList(i).Description, 13) <> "FenmeTix WiFi" And Left(devList(i).Description, 19) <> "FenmeTix Micro WiFi") Or (devList(i).ID <> &H403FC60 And devList(i).ID <> &H403FC61) Or Left(devList(i).Description, 14) = "FenmeTix USB A") Then
         nr = nr - 1
       Else
         usbDeviceList(ptr) = devList(i)
@@ -106,7 +106,7 @@ Public Module FTDICode
 
     Do
       mydata(data(0)) = usbIOSeq
-      usbIOSeq += 1
+      usbIOSeq = CByte((usbIOSeq + 1) Mod 256)
       usbDevice.Purge(FT_PURGE.FT_PURGE_RX Or FT_PURGE.FT_PURGE_TX)
       res = usbDevice.Write(mydata, mydata(0) + 1, len)
       If res <> 0 Then Return False

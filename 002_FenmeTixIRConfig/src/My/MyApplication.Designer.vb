@@ -1,7 +1,23 @@
 Namespace My
 
+    ''' <summary>
+    ''' The application framework starts the program with frmMain as its main window.
+    ''' </summary>
     Partial Friend Class MyApplication
 
+        <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
+        Public Sub New()
+            MyBase.New(Global.Microsoft.VisualBasic.ApplicationServices.AuthenticationMode.Windows)
+            Me.IsSingleInstance = False
+            Me.EnableVisualStyles = True
+            Me.SaveMySettingsOnExit = True
+            Me.ShutDownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
+        Protected Overrides Sub OnCreateMainForm()
+            Me.MainForm = Global.FenmeTix.IRConfig.frmMain
+        End Sub
     End Class
 
 End Namespace
