@@ -77,4 +77,15 @@ Public Class DevicemodeTests
         Assert.Contains(server.Log, Function(l) l.StartsWith("SETMODE device=1.3 mode=0x02"))
         Assert.Equal(3, server.Device(4))
     End Sub
+
+    <Fact>
+    Public Sub SetAllReachesEveryUnitOfTheBus()
+        server.Device(21) = server.Device(21) Or CByte(4)      ' features3 &H400: several units
+        server.AddDevice(0, 5)
+        Dim f = ShowEditor()
+        Ctl(Of CheckBox)(f, "_chkMode_0").Checked = False
+        Click(f, "cmdSetAll")
+        Assert.Contains(server.Log, Function(l) l.StartsWith("SETMODE device=0.all mode=0x02"))
+        Assert.Equal(2, server.Devices(5)(4))
+    End Sub
 End Class
