@@ -99,6 +99,8 @@ Namespace Global.FenmeTix.DirectIOHandler
       USBTxBuf(9) = mc.extmode_2
       Array.Copy(mc.extmode_ex, 0, USBTxBuf, 10, 8)
       Array.Copy(mc.extmode_ex2, 0, USBTxBuf, 18, 8)
+      Array.Copy(mc.status_input, 0, USBTxBuf, 26, 14)
+      Array.Copy(mc.rs232_mode, 0, USBTxBuf, 40, 16)
       Dim cnt As Integer = 0
       Dim success As Boolean
       Do

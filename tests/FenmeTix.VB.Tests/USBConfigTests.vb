@@ -34,9 +34,17 @@ Public Class USBConfigTests
         Dim receive = Ctl(Of CheckBox)(editor, "_chkMode_1")
         receive.Checked = Not receive.Checked
         Dim mode = CByte(If(receive.Checked, 3, 1))
+        ' Analog input 1 of "Status Eingänge", inverted, with threshold 77.
+        Ctl(Of CheckBox)(editor, "_chkInvert_2").Checked = True
+        Ctl(Of TextBox)(editor, "_txtAnalog_2").Text = "77"
         Click(editor, "cmdSet")
         Assert.Equal(mode, FTDI.ModeFrames.Last()(4))
         Assert.Equal(mode, FTDI.Status(5))
         Assert.Empty(boxes)
+
+        Click(f, "cmdConfig")
+        editor = OpenForm("frmSetModusEx")
+        Assert.True(Ctl(Of CheckBox)(editor, "_chkInvert_2").Checked)
+        Assert.Equal("77", Ctl(Of TextBox)(editor, "_txtAnalog_2").Text)
     End Sub
 End Class
