@@ -93,7 +93,7 @@ namespace FenmeTix.Stubs
 			Device[4] = 0x03;
 			Put(Device, 12, Capabilities.FN_IR | Capabilities.FN_SER | Capabilities.FN_TRANSL | Capabilities.FN_LAN | Capabilities.FN_IRDB | Capabilities.FN_HTML, 4);
 			Put(Device, 16, Capabilities.FN2_ONEWIRE | Capabilities.FN2_STATEIO_ANALOG, 4);
-			Put(Device, 20, Capabilities.FN3_ANALOG_LEVEL | Capabilities.FN3_WLAN | 2, 4);   // 38 kHz receiver
+			Put(Device, 20, Capabilities.FN3_ANALOG_LEVEL | Capabilities.FN3_WLAN | Capabilities.FN3_TRANSLATOR_IRDB | 2, 4);   // 38 kHz receiver
 			Device[28] = 0x02;                                                                 // which is used
 			Put(Device, 24, Capabilities.FN4_DEVICETYPE_LAN_2_3, 4);
 			PutText(Device, 74, "D6.05.10", 8);                                                // D: with a display
@@ -421,6 +421,10 @@ namespace FenmeTix.Stubs
 							if (Devices[i] == null) continue;
 							p[3] = (byte)Math.Max(p[3], i / 16 + 1);   // buses
 							Devices[i].CopyTo(p, 12 + i * RecordSize);
+							// The units of a bus that holds several report FN3_MULTISTREAM.
+							int features3 = 12 + i * RecordSize + 20;
+							if (Devices.Skip(i & ~15).Take(16).Count(d => d != null) > 1)
+								Put(p, features3, BitConverter.ToUInt32(p, features3) | Capabilities.FN3_MULTISTREAM, 4);
 						}
 						Reply(c, FenmeTixCommand.STATUS_DEVICEMODEEX3, p);
 						break;

@@ -80,7 +80,6 @@ Public Class DevicemodeTests
 
     <Fact>
     Public Sub SetAllReachesEveryUnitOfTheBus()
-        server.Device(21) = server.Device(21) Or CByte(4)      ' features3 &H400: several units
         server.AddDevice(0, 5)
         Dim f = ShowEditor()
         Ctl(Of CheckBox)(f, "_chkMode_0").Checked = False

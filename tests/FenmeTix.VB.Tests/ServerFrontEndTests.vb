@@ -11,28 +11,33 @@ Public Class ServerFrontEndTests
         ' frmStart makes the folder of irserver.ini when the program starts.
         Dim ini = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "FenmeTix", "irserver.ini")
         IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(ini))
+        ' The machine's own settings are kept and written back after.
+        Dim kept = If(IO.File.Exists(ini), IO.File.ReadAllBytes(ini), Nothing)
         IO.File.Delete(ini)
-        Dim f As New frmParameter
-        f.Show()
-        f.chkUSB.Checked = True
-        f._txtIP_1.Text = "127.0.0.2"
-        f.txtWait.Text = "250"
-        f.cmbLoglevel.SelectedIndex = 3
-        f.chkWeb.Checked = False
-        f.txtParm.Text = "-extra  -more"
-        Click(f, "cmdSave")
-        Assert.Equal({"-delay", "250", "-loglevel", "3", "-no_web", "-extra", "-more", "usb;127.0.0.2"}, IO.File.ReadAllLines(ini))
+        Try
+            Dim f As New frmParameter
+            f.Show()
+            f.chkUSB.Checked = True
+            f._txtIP_1.Text = "127.0.0.2"
+            f.txtWait.Text = "250"
+            f.cmbLoglevel.SelectedIndex = 3
+            f.chkWeb.Checked = False
+            f.txtParm.Text = "-extra  -more"
+            Click(f, "cmdSave")
+            Assert.Equal({"-delay", "250", "-loglevel", "3", "-no_web", "-extra", "-more", "usb;127.0.0.2"}, IO.File.ReadAllLines(ini))
 
-        f = New frmParameter
-        f.Show()
-        Assert.True(f.chkUSB.Checked)
-        Assert.False(f.chkLAN.Checked)
-        Assert.Equal("127.0.0.2", f._txtIP_1.Text)
-        Assert.Equal("250", f.txtWait.Text)
-        Assert.Equal(3, f.cmbLoglevel.SelectedIndex)
-        Assert.False(f.chkWeb.Checked)
-        Assert.Equal("-extra -more", f.txtParm.Text)
-        IO.File.Delete(ini)
+            f = New frmParameter
+            f.Show()
+            Assert.True(f.chkUSB.Checked)
+            Assert.False(f.chkLAN.Checked)
+            Assert.Equal("127.0.0.2", f._txtIP_1.Text)
+            Assert.Equal("250", f.txtWait.Text)
+            Assert.Equal(3, f.cmbLoglevel.SelectedIndex)
+            Assert.False(f.chkWeb.Checked)
+            Assert.Equal("-extra -more", f.txtParm.Text)
+        Finally
+            If kept Is Nothing Then IO.File.Delete(ini) Else IO.File.WriteAllBytes(ini, kept)
+        End Try
     End Sub
 
     <Fact>
