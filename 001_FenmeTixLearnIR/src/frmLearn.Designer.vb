@@ -122,6 +122,7 @@ Partial Class frmLearn
         Me.Controls.Add(Me.cmdLink)
         Me.Controls.Add(Me.cmdEnd)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
+        Me.Location = New System.Drawing.Point(4, 30)
         Me.MaximizeBox = False
         Me.MinimizeBox = False
         Me.Name = "frmLearn"

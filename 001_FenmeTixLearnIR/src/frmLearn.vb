@@ -66,11 +66,11 @@ Public Class frmLearn
         Dim stat As NETWORKLEARNSTAT
         Dim command As String = txtCommand.Text
 
-        lblStatus.Text = "Bitte Taste der Fernbedienung drücken ..."
+        lblStatus.Text = Localize.getTranslation("frmLearn.Press", "Bitte Taste der Fernbedienung drücken ...")
         Application.DoEvents()
         result = irt.LearnCommand(txtRemote.Text, command)
         If IsNothing(result) Then
-            lblStatus.Text = "Timeout"
+            lblStatus.Text = Localize.getTranslation("frmLearn.Timeout", "Timeout")
             Exit Sub
         End If
         If result.GetType.Name = "NETWORKSTATUS" Then
@@ -80,10 +80,10 @@ Public Class frmLearn
         End If
         stat = CType(result, NETWORKLEARNSTAT)
         If stat.learnok = 0 Then
-            lblStatus.Text = "Befehl nicht gelernt"
+            lblStatus.Text = Localize.getTranslation("frmLearn.NotLearned", "Befehl nicht gelernt")
             Exit Sub
         End If
-        lblStatus.Text = "Gelernt: " & stat.remote & " / " & Trim(stat.received) & " (" & stat.carrier & " kHz, " & stat.num_commands & " Befehle)"
+        lblStatus.Text = Localize.getTranslation("frmLearn.Learned", "Gelernt: ") & stat.remote & " / " & Trim(stat.received) & " (" & stat.carrier & " kHz, " & stat.num_commands & Localize.getTranslation("frmLearn.Commands", " Befehle)")
         ' The new command shows in the list.
         If Not txtRemote.Items.Contains(txtRemote.Text) Then txtRemote.Items.Add(txtRemote.Text)
         FillCommands()

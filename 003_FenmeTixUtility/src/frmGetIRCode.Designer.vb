@@ -118,6 +118,7 @@
         Me.Controls.Add(Me.cmdRead)
         Me.Controls.Add(Me.cmdEnd)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
+        Me.Location = New System.Drawing.Point(4, 30)
         Me.MaximizeBox = False
         Me.MinimizeBox = False
         Me.Name = "frmGetIRCode"

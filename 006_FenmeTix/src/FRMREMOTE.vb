@@ -43,7 +43,18 @@ Partial Friend Class frmRemote
 		Utility.Localize.InitTranslation(lang)
 		Utility.Localize.TranslateForm(Me.Name)
 
-		irt = New GUI.GUIClient(irtaddr, irtport)
+		Try
+			irt = New GUI.GUIClient(irtaddr, irtport)
+		Catch ex As NET.FenmeTixConnectionException
+			' No server there: the menus go off and frmIP asks for another address. Leaving it without
+			' a connection ends the program.
+			MsgBox(ex.Message, MsgBoxStyle.Exclamation, "FenmeTix Error")
+			Call DisableMenu()
+			If IsNothing(irt) Then
+				Me.Close()
+				Exit Sub
+			End If
+		End Try
 
 		bi = irt.getBusinfo()
 		' The menu is hidden by default, so it stays hidden when no bus info comes back or it has

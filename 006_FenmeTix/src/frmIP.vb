@@ -16,8 +16,11 @@ Public Class frmIP
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "FenmeTix Error")
             Exit Sub
         End Try
-        frmRemote.DisposeDialogs()
-        irt.Close()
+        ' At start, with no server reached, there is no connection yet.
+        If Not IsNothing(irt) Then
+            frmRemote.DisposeDialogs()
+            irt.Close()
+        End If
         irt = ir
         Me.Close()
     End Sub

@@ -2,7 +2,7 @@
 ''' Opens the GUI client's main window as the program does (its default instance, with this
 ''' process's arguments) and uses each menu item in turn, printing the dialogs open after each:
 ''' "menu: embedded dialogs | other windows". The address for "IP Adresse" comes from the
-''' environment variable FENMETIX_NEW_SERVER ("host:port").
+''' environment variable FENMETIX_NEW_SERVER ("host:port"); message boxes are closed with OK.
 ''' </summary>
 Module Driver
     Private window As FenmeTix.frmRemote
@@ -10,9 +10,9 @@ Module Driver
 
     Sub Main()
         window = FenmeTix.My.MyProject.Forms.frmRemote
+        ipTimer.Start()
         window.Show()
         Application.DoEvents()
-        ipTimer.Start()
         Use("Befehl Senden", window._mnuSendItem_10)
         Use("Device Status", window._mnuModus_10)
         Use("Befehle Lernen", window._mnuModus_11)
@@ -39,9 +39,13 @@ Module Driver
                           String.Join(",", Application.OpenForms.Cast(Of Form).Where(Function(f) f IsNot window And f.TopLevel And f.Visible).Select(Function(f) f.Name)))
     End Sub
 
-    ''' <summary>Answers frmIP with the new address.</summary>
+    ''' <summary>Answers frmIP with the new address, and message boxes with OK.</summary>
     Private Sub ipTimer_Tick(sender As Object, e As EventArgs) Handles ipTimer.Tick
         For Each f As Form In Application.OpenForms
+            If f.GetType().Name.Contains("MessageBox") Then
+                f.DialogResult = DialogResult.OK
+                Exit For
+            End If
             If f.Name = "frmIP" And f.Visible Then
                 Dim address = Environment.GetEnvironmentVariable("FENMETIX_NEW_SERVER").Split(":"c)
                 f.Controls("txtHost").Text = address(0)
