@@ -65,8 +65,8 @@ namespace FenmeTix.NET
 				send_mask = (uint)(source[k+7]*256 | source[k+6]); 
 				version = asciiEncoding.GetString(source,k+8,8).Trim();
 				// A version starting with NUL counts as absent. An all-whitespace field trims to
-				// an empty string, and version[0] then throws.
-				if (version[0] == 0) version = "";
+				// an empty string and is kept as such.
+				if (version.Length > 0 && version[0] == 0) version = "";
 				remote = "";
 				command = "";
 				remote2 = "";
@@ -79,7 +79,7 @@ namespace FenmeTix.NET
 				send_mask = (uint)(source[k+7]*256 | source[k+6]);
 				extended_mode = source[k+18];
 				version = asciiEncoding.GetString(source,k+8,8).Trim();
-				if (version[0] == 0) version = "";
+				if (version.Length > 0 && version[0] == 0) version = "";
 				remote = "";
 				command = "";
 				remote2 = "";
@@ -93,7 +93,7 @@ namespace FenmeTix.NET
 				extended_mode = source[k+18];
 				features = (uint)(source[k+22]*0x1000000 | source[k+21]*0x10000 | source[k+20]*256 | source[k+19]);
 				version = asciiEncoding.GetString(source,k+8,8).Trim();
-				if (version[0] == 0) version = "";
+				if (version.Length > 0 && version[0] == 0) version = "";
 				remote = "";
 				command = "";
 				remote2 = "";
@@ -108,7 +108,7 @@ namespace FenmeTix.NET
 				extended_mode2 = source[k+23];
 				features = (uint)(source[k+22]*0x1000000 | source[k+21]*0x10000 | source[k+20]*256 | source[k+19]);
 				version = asciiEncoding.GetString(source,k+8,8).Trim();
-				if (version[0] == 0) version = "";
+				if (version.Length > 0 && version[0] == 0) version = "";
 				remote = "";
 				command = "";
 				remote2 = "";
@@ -123,7 +123,7 @@ namespace FenmeTix.NET
 				extended_mode2 = source[k+23];
 				features = (uint)(source[k+22]*0x1000000 | source[k+21]*0x10000 | source[k+20]*256 | source[k+19]);
 				version = asciiEncoding.GetString(source,k+8,8).Trim();
-				if (version[0] == 0) version = "";
+				if (version.Length > 0 && version[0] == 0) version = "";
 				remote = "";
 				command = "";
 				remote2 = "";
@@ -156,7 +156,7 @@ namespace FenmeTix.NET
 				extended_mode4 = 0;
 
 				version = asciiEncoding.GetString(source,k+18,8).Trim();
-				if (version[0] == 0) version = "";
+				if (version.Length > 0 && version[0] == 0) version = "";
 				remote = "";
 				command = "";
 				remote2 = "";
@@ -191,7 +191,7 @@ namespace FenmeTix.NET
 				extended_mode4 = 0;
 
 				version = asciiEncoding.GetString(source,k+18,8).Trim();
-				if (version[0] == 0) version = "";
+				if (version.Length > 0 && version[0] == 0) version = "";
 				remote = "";
 				command = "";
 				remote2 = "";
