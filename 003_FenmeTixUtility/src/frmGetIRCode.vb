@@ -76,8 +76,7 @@ Friend Class frmGetIRCode
             Exit Sub
         End If
         code = CType(ret, NETWORKLEARN)
-        ' data(0) holds the length byte itself, the code follows it.
-        For i = 1 To code.commandlen - 1
+        For i = 0 To code.commandlen - 1
             hex = hex & Format(code.data(i), "X2") & " "
         Next
         txtCode.Text = Trim(hex)

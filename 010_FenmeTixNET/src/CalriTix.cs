@@ -446,8 +446,8 @@ namespace FenmeTix.NET
 		}
 
 		/// <summary>
-		/// The IR code the server holds for a command (GET_IRCODE): a NETWORKLEARN whose data
-		/// starts with its length byte, or a NETWORKSTATUS.
+		/// The IR code the server holds for a command (GET_IRCODE): a NETWORKLEARN, or a
+		/// NETWORKSTATUS.
 		/// </summary>
 		public object GetIRCode(string remote, string command)
 		{

@@ -573,7 +573,7 @@ namespace FenmeTix.NET
         public NETWORKLEARN(byte[] content)
         {
             adress = (Int16)((content[1] << 8) | content[0]);
-            commandlen = content[4];
+            commandlen = (Int16)((content[3] << 8) | content[2]);
             for (int x = 4; x < commandlen + 4; x++) data[x - 4] = content[x];
         }
     }

@@ -371,8 +371,8 @@ namespace FenmeTix.Stubs
 						if (cmd == null || cmd[1] == "") { Status(c, 4, 1, "No IR code for " + remote + " " + command); break; }
 						byte[] code = Hex(cmd[1]);
 						byte[] p = new byte[NETWORKLEARN.size - 8];
-						p[4] = (byte)(code.Length + 1);            // the length counts itself
-						code.CopyTo(p, 5);
+						Put(p, 2, code.Length, 2);
+						code.CopyTo(p, 4);
 						Print("GETIRCODE remote=" + remote + " command=" + command);
 						Reply(c, FenmeTixCommand.STATUS_LEARNDIRECT, p);
 						break;
