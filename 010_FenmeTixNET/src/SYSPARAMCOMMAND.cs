@@ -99,7 +99,8 @@ namespace FenmeTix.NET
 			for (int i=0; i<=7; i++)
 			{
 				source=IPStringToByte(this.access_mask[i]);
-				// No null check here, unlike the other lists.
+				if (source==null)
+					return(null);
 				Array.Copy(source, 0, bData, offset, 4);
 				offset+=4;
 			}
