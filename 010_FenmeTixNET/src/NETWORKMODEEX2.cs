@@ -77,7 +77,7 @@ namespace FenmeTix.NET
 					}
 					
 					stat[j,i].version = asciiEncoding.GetString(source,k+36,8).Trim();
-					if (stat[j,i].version[0] == 0) stat[j,i].version = "";
+					if (stat[j,i].version.Length > 0 && stat[j,i].version[0] == 0) stat[j,i].version = "";
 					stat[j,i].remote = asciiEncoding.GetString(source,k+46,80).Trim();
 					// Each text field starting with NUL is reset to an empty string; an all-space
 					// field trims to empty and indexing it throws.

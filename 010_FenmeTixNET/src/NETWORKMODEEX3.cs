@@ -104,7 +104,7 @@ namespace FenmeTix.NET
 					
 					
 					stat[j,i].version = asciiEncoding.GetString(source,k+58+16,8).Trim();
-					if (stat[j,i].version[0] == 0) stat[j,i].version = "";
+					if (stat[j,i].version.Length > 0 && stat[j,i].version[0] == 0) stat[j,i].version = "";
 					stat[j,i].remote = asciiEncoding.GetString(source,k+68+16,80).Trim();
 					if (stat[j,i].remote[0] == 0) stat[j,i].remote = "";
 					stat[j,i].command = asciiEncoding.GetString(source,k+148+16,20).Trim();

@@ -73,6 +73,9 @@ namespace FenmeTix.NET.Tests
 			Assert.Equal(0x02, after.extended_mode2);
 			Assert.Equal(2, after.extended_mode_ex[1]);
 			Assert.Equal("tv", after.remote);
+
+			for (int i = 74; i < 82; i++) server.Device[i] = (byte)' ';
+			Assert.Equal("", ((MODEINFO)irt.GetDeviceModeEx3()).stat[0, 0].version);
 		}
 
 		[Fact]
