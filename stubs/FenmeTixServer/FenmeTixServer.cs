@@ -114,6 +114,13 @@ namespace FenmeTix.Stubs
 			return null;
 		}
 
+		/// <summary>The command of a remote, { name, IR code }, or null.</summary>
+		string[] Command(string remote, string command)
+		{
+			List<string[]> list = Commands(remote);
+			return list == null ? null : list.Find(x => string.Equals(x[0], command, StringComparison.OrdinalIgnoreCase));
+		}
+
 		/// <summary>Stores a command (and its IR code) under a remote, which is made if new.</summary>
 		public void AddCommand(string remote, string command, string code)
 		{
@@ -206,12 +213,10 @@ namespace FenmeTix.Stubs
 		/// <summary>Pushes a received IR code to every client.</summary>
 		public void Push(string remote, string command)
 		{
-			List<string[]> list;
 			string code = "";
 			lock (gate)
 			{
-				list = Commands(remote);
-				string[] c = list == null ? null : list.Find(x => string.Equals(x[0], command, StringComparison.OrdinalIgnoreCase));
+				string[] c = Command(remote, command);
 				if (c != null) code = c[1];
 			}
 			Print("RECEIVE remote=" + remote + " command=" + command);
@@ -333,7 +338,7 @@ namespace FenmeTix.Stubs
 			switch (q[0])
 			{
 				case FenmeTixCommand.SEND:
-					if (Commands(remote) == null || Commands(remote).Find(x => string.Equals(x[0], command, StringComparison.OrdinalIgnoreCase)) == null)
+					if (Command(remote, command) == null)
 					{
 						Status(c, 4, 1, "Unknown remote or command: " + remote + " " + command);
 						break;
@@ -367,7 +372,7 @@ namespace FenmeTix.Stubs
 					}
 				case FenmeTixCommand.GET_IRCODE:
 					{
-						string[] cmd = Commands(remote) == null ? null : Commands(remote).Find(x => string.Equals(x[0], command, StringComparison.OrdinalIgnoreCase));
+						string[] cmd = Command(remote, command);
 						if (cmd == null || cmd[1] == "") { Status(c, 4, 1, "No IR code for " + remote + " " + command); break; }
 						byte[] code = Hex(cmd[1]);
 						byte[] p = new byte[NETWORKLEARN.size - 8];
