@@ -610,10 +610,11 @@ OKX:
         Dim stat As MODELINEEX = info.stat(dev, bus)
         Dim sysb As Object = Nothing
         Dim wlb As Object = Nothing
+        Dim adr As Integer = dev + bus * 256
 
-        If stat.features And Capabilities.FN_LAN Then sysb = irt.getSysParameter(CUInt(dev + bus * 256))
-        If stat.features3 And Capabilities.FN3_WLAN Then wlb = irt.getWLANParameter(CUInt(dev + bus * 256))
-        FillModusDialogEx(stat, TryCast(sysb, SYSPARMSTATUSBUFFER), TryCast(wlb, WLANSTATUSBUFFER), dev + bus * 256)
+        If stat.features And Capabilities.FN_LAN Then sysb = irt.getSysParameter(CUInt(adr))
+        If stat.features3 And Capabilities.FN3_WLAN Then wlb = irt.getWLANParameter(CUInt(adr))
+        FillModusDialogEx(stat, TryCast(sysb, SYSPARMSTATUSBUFFER), TryCast(wlb, WLANSTATUSBUFFER), adr)
     End Sub
 
     Public Sub EnableWLAN(ByVal en As Boolean)
