@@ -46,7 +46,12 @@ Public Class frmLink
 
         result = irt.GetCommandlist(txtRemote.Text)
         If IsNothing(result) = True Then Exit Sub
-        ' Any other result, including an error status, just leaves the list empty with no message.
+        'Fehler Holen?
+        If result.GetType.Name = "NETWORKSTATUS" Then
+            FenmeTixError(result)
+            Exit Sub
+        End If
+        ' Any other result just leaves the list empty with no message.
         If result.GetType.Name <> "COMMANDBUFFER" Then Exit Sub
 
         commandlist = CType(result, COMMANDBUFFER)
