@@ -73,7 +73,9 @@ Public Module Localize
     Private Sub TranslateMenu(ByVal parent As System.Windows.Forms.MenuStrip, ByVal frmname As String)
         Dim i As Integer
         For i = 0 To parent.Items.Count - 1
-            TranslateMenuHeader(parent.Items.Item(i), frmname)
+            If TypeOf parent.Items.Item(i) Is System.Windows.Forms.ToolStripMenuItem Then
+                TranslateMenuHeader(parent.Items.Item(i), frmname)
+            End If
         Next
     End Sub
     Private Sub TranslateMenuHeader(ByRef ctrl As System.Windows.Forms.ToolStripMenuItem, ByRef frmName As String)
