@@ -36,6 +36,7 @@ Public Module Utility
         ' An already visible dialog is left as is; a hidden one is replaced by a new instance.
         If AnalogPegelVisible() Then Exit Sub
         irt = ir
+        AnalogPegelDispose()
         diaPegel = New frmAnalogPegel
         If Not (IsNothing(parent)) Then
             ' A Form must stop being top-level before it can be added to another control's
@@ -90,6 +91,7 @@ Public Module Utility
     Public Sub ShowAnalogIO(ByVal ir As NET.CalriTix, ByVal parent As System.Windows.Forms.Form, ByVal xsize As Integer, ByVal ysize As Integer, ByVal resize As Boolean)
         If AnalogIOVisible() Then Exit Sub
         irt = ir
+        AnalogIODispose()
         diaAnalogIO = New frmAnalogIO
         If Not (IsNothing(parent)) Then
             diaAnalogIO.TopLevel = False
@@ -135,6 +137,7 @@ Public Module Utility
     Public Sub ShowGetIRCode(ByVal ir As NET.CalriTix, ByVal parent As System.Windows.Forms.Form, ByVal xsize As Integer, ByVal ysize As Integer, ByVal resize As Boolean)
         If GetIRCodeVisible() Then Exit Sub
         irt = ir
+        GetIRCodeDispose()
         diaGetIRCode = New frmGetIRCode
         If Not (IsNothing(parent)) Then
             diaGetIRCode.TopLevel = False
