@@ -177,6 +177,8 @@ Friend Class frmAnalogIO
         result = irt.getAnalogInput(0, count, CByte(10 Or Me.cmbResolution.SelectedIndex * 64), id)
         If result.GetType.Name = "NETWORKSTATUS" Then
             ns = result
+            Me.Timer2.Enabled = False
+            Application.DoEvents()
             FenmeTixError(ns)
             Exit Sub
         End If
@@ -206,8 +208,8 @@ Friend Class frmAnalogIO
             End If
         Next i
         If count > 0 Then
-            showTemps()
             Me.Timer2.Enabled = True
+            showTemps()
         Else
             Me.Timer2.Enabled = False
         End If
