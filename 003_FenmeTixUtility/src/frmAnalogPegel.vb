@@ -125,6 +125,7 @@ Friend Class frmAnalogPegel
         Me.cmbOnRemote2.Items.Clear()
         Me.cmbOffRemote1.Items.Clear()
         Me.cmbOffRemote2.Items.Clear()
+        cmbOutput.SelectedIndex = 0
         Dim rc As Object = Utility.irt.GetRemotelist
 
 
@@ -212,14 +213,23 @@ Friend Class frmAnalogPegel
             MsgBox("Illegal Value in Switch Level: " & txtLevel.Text & ControlChars.NewLine & fe.Message, MsgBoxStyle.Exclamation, _
              "Format Error")
             Exit Sub
+        Catch oe As OverflowException
+            MsgBox("Illegal Value in Switch Level: " & txtLevel.Text & ControlChars.NewLine & oe.Message, MsgBoxStyle.Exclamation, _
+             "Range Error")
+            Exit Sub
         End Try
         Try
-            ' CByte limits the off delay to 0 to 255 seconds.
-            anlg_cmd.level_off_delay = CByte(Convert.ToUInt16(txtDelay.Text))
+            ' The off delay is cut to 255 seconds so that it fits one byte.
+            anlg_cmd.level_off_delay = CByte(Min(CInt(Convert.ToUInt16(txtDelay.Text)), 255))
         Catch fe As FormatException
             MsgBox("Illegal Value in Switch off Delay: " & txtDelay.Text & ControlChars.NewLine & fe.Message, _
              MsgBoxStyle.Exclamation, _
              "Format Error")
+            Exit Sub
+        Catch oe As OverflowException
+            MsgBox("Illegal Value in Switch off Delay: " & txtDelay.Text & ControlChars.NewLine & oe.Message, _
+             MsgBoxStyle.Exclamation, _
+             "Range Error")
             Exit Sub
         End Try
         Try
@@ -229,6 +239,11 @@ Friend Class frmAnalogPegel
              MsgBoxStyle.Exclamation, _
              "Format Error")
             Exit Sub
+        Catch oe As OverflowException
+            MsgBox("Illegal Value in Macro On Delay: " & txtOnDelay.Text & ControlChars.NewLine & oe.Message, _
+             MsgBoxStyle.Exclamation, _
+             "Range Error")
+            Exit Sub
         End Try
         Try
             anlg_cmd.macro_off_delay = Convert.ToUInt16(txtOffDelay.Text)
@@ -236,6 +251,11 @@ Friend Class frmAnalogPegel
             MsgBox("Illegal Value in Macro Off Delay: " & txtOffDelay.Text & ControlChars.NewLine & fe.Message, _
              MsgBoxStyle.Exclamation, _
              "Format Error")
+            Exit Sub
+        Catch oe As OverflowException
+            MsgBox("Illegal Value in Macro Off Delay: " & txtOffDelay.Text & ControlChars.NewLine & oe.Message, _
+             MsgBoxStyle.Exclamation, _
+             "Range Error")
             Exit Sub
         End Try
         ' A slot is filled only when both remote and command are chosen; otherwise it keeps its
