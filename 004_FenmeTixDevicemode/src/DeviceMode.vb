@@ -157,6 +157,9 @@ Public Module DeviceMode
             dlgSetmodusEx.txtHotcommand.Enabled = False
             dlgSetmodusEx.txtMAC.Enabled = False
             dlgSetmodusEx.lblHot1.Enabled = False
+            dlgSetmodusEx.txtHotremote2.Enabled = False
+            dlgSetmodusEx.txtHotcommand2.Enabled = False
+            dlgSetmodusEx.lblHot2.Enabled = False
             dlgSetmodusEx.lblWakeOnLANMac.Enabled = False
             dlgSetmodusEx.chkUSBWakeup.Enabled = False
             showSetModusExDialog(Nothing, 0, 0, False, True)
