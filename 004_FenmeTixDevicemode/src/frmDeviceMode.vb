@@ -87,7 +87,7 @@ Friend Class frmDeviceMode
                     If .stat(dev, bus).version = "" Then Continue For
                     hinfo = New HARDWAREINFO(.stat(dev, bus))
                     ttext = hinfo.BaseDevice
-                    If Mid(ttext, 1, 34) = "FenmeTix LAN Controller Multistream" Then
+                    If Mid(ttext, 1, 35) = "FenmeTix LAN Controller Multistream" Then
                         ttext = ttext & " [ID:" & dev.ToString & "]"
                         If dev = 0 And hinfo.IP.Length > 3 Then
                             ttext = ttext & "[" + Trim(hinfo.IP) & "]"
@@ -127,6 +127,6 @@ Friend Class frmDeviceMode
     End Sub
 
     Private Sub tvwStat_DoubleClick(sender As Object, e As EventArgs) Handles tvwStat.DoubleClick
-        DevSelected()
+        If cmdSet.Enabled Then DevSelected()
     End Sub
 End Class
