@@ -133,10 +133,11 @@ Friend Class frmSetModus
 				End If
 			End If
 		End If
-		' A hidden mode checkbox takes its bit from cmbRepeat instead. Index 1 ("25") sets the
-		' bit, so device_mode bit 6 round-trips through the combo once Fast Mode is hidden.
+		' The hidden Fast Mode checkbox (bit 6) takes its bit from cmbRepeat instead. Index 1
+		' ("25") sets the bit, so device_mode bit 6 round-trips through the combo once Fast Mode is
+		' hidden. Any other hidden box sends its own check state.
 		For connection = 0 To 7
-			If getCheckbox("chkMode", connection).Visible Then
+			If getCheckbox("chkMode", connection).Visible Or connection <> 6 Then
 				mode_mask = Mode_mask Or IIf(getCheckbox("chkMode", connection).CheckState, System.Math.Pow(2, connection), 0)
 			Else
 				mode_mask = Mode_mask Or IIf(cmbRepeat.SelectedIndex, System.Math.Pow(2, connection), 0)
