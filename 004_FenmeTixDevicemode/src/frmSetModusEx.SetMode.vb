@@ -304,9 +304,9 @@ Partial Friend Class frmSetModusEx
                     ' The text is rewritten to the value sent, capped at 255 so that it fits one
                     ' byte.
                     If getControl("txtAnalog", GI).Text = "" Then getControl("txtAnalog", GI).Text = "0"
-                    If CUInt(getControl("txtAnalog", GI).Text) < 0 Then getControl("txtAnalog", GI).Text = "0"
-                    If CUInt(getControl("txtAnalog", GI).Text) > 255 Then getControl("txtAnalog", GI).Text = "255"
-                    statout(GI + 6) = CUInt(getControl("txtAnalog", GI).Text)
+                    If Val(getControl("txtAnalog", GI).Text) <= 0 Then getControl("txtAnalog", GI).Text = "0"
+                    If Val(getControl("txtAnalog", GI).Text) > 255 Then getControl("txtAnalog", GI).Text = "255"
+                    statout(GI + 6) = CUInt(Val(getControl("txtAnalog", GI).Text))
                 End If
             End If
         Next
@@ -343,6 +343,7 @@ Partial Friend Class frmSetModusEx
                 End If
             Next
             MK1.udp_str_adr = txtUDPIP.Text
+            If Val(txtUDPPort.Text) > 65535 Then txtUDPPort.Text = CStr(65535)
             MK1.udp_port = CUShort(Val(txtUDPPort.Text))
             MK1.broadcast_relay = CByte(chkUDPBroadcast.CheckState)
             ' The conversion of True to -1 makes nchg an all-ones mask, so bit 1 is set only when
