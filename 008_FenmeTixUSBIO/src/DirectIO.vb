@@ -32,6 +32,7 @@ Public Module DirectIO
       success = ReadUSBData(USBRxBuf, 199, 1000)
       cnt += 1
     Loop While Not success And cnt < 5
+    If Not success Then Return Nothing
     Dim g As New SYSPARMSTATUSBUFFER(USBRxBuf)
     Return g
   End Function
@@ -46,6 +47,7 @@ Public Module DirectIO
       success = ReadUSBDataAvailable(USBRxBuf, 1393, 500)
       cnt += 1
     Loop While success = 0 And cnt < 5
+    If success <= 0 Then Return Nothing
     ReDim Preserve USBRxBuf(success - 1)
     Dim lblGUIIDStatus As New NET.MODELINEEX(USBRxBuf)
     Return lblGUIIDStatus
@@ -63,6 +65,7 @@ Public Module DirectIO
       success = ReadUSBData(USBRxBuf, 134, 1000)
       cnt += 1
     Loop While Not success And cnt < 5
+    If Not success Then Return Nothing
     Array.ConstrainedCopy(USBRxBuf, 7, USBTxBuf, 0, 127)
     Dim g As New WLANSTATUSBUFFER(USBTxBuf)
     g.connected_if = 1
