@@ -291,11 +291,15 @@ Partial Friend Class frmDeviceDB
 
             If (Mid(cmbDevice.Text, 8, 7) < "5.05.08") Then
                 cmbAux.Enabled = False
+            Else
+                cmbAux.Enabled = True
             End If
 
 
             If (Mid(cmbDevice.Text, 8, 7) < "5.08.10") Then
                 chkRelay.Enabled = False
+            Else
+                chkRelay.Enabled = True
             End If
 
             ' Below 5.08.25 every receive, LAN, binary and IP option is disabled together.
