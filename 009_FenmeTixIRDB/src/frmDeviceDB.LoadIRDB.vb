@@ -101,13 +101,21 @@ Partial Friend Class frmDeviceDB
             Dim stag As String
             stag = tvwRemotes.Nodes(i).Tag
             ' Nodes with a tag of "*", a first character of "0" or higher, or a tag longer than 2
-            ' characters count as configured and are reset. Only top-level remote nodes are
-            ' visited here.
+            ' characters count as configured and are reset. Remote nodes and their command
+            ' nodes are visited here.
             If stag = "*" Or Mid(stag, 1, 1) >= "0" Or Len(stag) > 2 Then
                 tvwRemotes.Nodes(i).NodeFont = Nothing
                 tvwRemotes.Nodes(i).Tag = ""
                 tvwRemotes.Nodes(i).ForeColor = System.Drawing.Color.Black
             End If
+            For Each c As TreeNode In tvwRemotes.Nodes(i).Nodes
+                stag = c.Tag
+                If stag = "*" Or Mid(stag, 1, 1) >= "0" Or Len(stag) > 2 Then
+                    c.NodeFont = Nothing
+                    c.Tag = ""
+                    c.ForeColor = System.Drawing.Color.Black
+                End If
+            Next c
         Next i
 
         ' Initialize IRDBHeader
@@ -323,6 +331,7 @@ Partial Friend Class frmDeviceDB
         Else
             If ret.GetType.Name = "NETWORKSTATUS" Then
                 FenmeTix.Utility.Utility.FenmeTixError(ret)
+                Return True
             Else
                 header = ret
                 If header.header.type <> 9 And header.header.type <> 18 And header.header.type <> 19 And header.header.type <> 20 Then Return False
