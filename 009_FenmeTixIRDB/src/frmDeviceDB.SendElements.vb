@@ -114,7 +114,7 @@ Partial Friend Class frmDeviceDB
                     irdbc.action = Trim(Mid(tvwRemotes.Nodes(node).Tag, 22))
                 End If
                 ns = irt.SendIRDBCommand(irdbc)
-                ns = StoreIRDBActions(node, elemNum)
+                If IsNothing(ns) Then ns = StoreIRDBActions(node, elemNum)
             End If
         End If
         ' Any returned status counts as a failure: it is reported and UInt16.MaxValue is returned
@@ -286,6 +286,7 @@ Partial Friend Class frmDeviceDB
             End If
             frmAction.SetEZMode()
             frmAction.ShowDialog()
+            frmAction.Dispose()
             mnuPopUpTree.Close()
             ' "~~~~~" leaves the node unchanged; a result starting with "A" becomes its tag,
             ' anything else clears it.
