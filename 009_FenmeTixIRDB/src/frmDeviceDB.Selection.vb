@@ -23,7 +23,7 @@ Partial Friend Class frmDeviceDB
 	Private Sub AuswahlAufheben_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AuswahlAufheben.Click
 		With tvwRemotes.SelectedNode
 			.NodeFont = Nothing
-			.ForeColor = Color.Red
+			.ForeColor = Color.Empty
 			.Tag = ""
 		End With
 	End Sub
@@ -52,6 +52,7 @@ Partial Friend Class frmDeviceDB
 
 		End If
 		frmProperties.ShowDialog()
+		frmProperties.Dispose()
 	End Sub
 	Private Sub txtName_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtName.TextChanged
 		' Tag set to 1 records that the name changed; typing and picking from the list both set
