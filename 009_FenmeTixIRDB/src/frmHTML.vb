@@ -97,6 +97,9 @@ Friend Class frmHTML
 		End If
 		
 		ret = irt.getHTMLFilenames
+		If IsNothing(ret) Then
+			Exit Sub
+		End If
 		If ret.GetType.Name = "NETWORKSTATUS" Then
 			FenmeTix.Utility.Utility.FenmeTixError(ret)
 			Exit Sub
