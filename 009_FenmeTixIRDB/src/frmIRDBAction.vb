@@ -219,7 +219,7 @@ Partial Friend Class frmIRDBAction
             getControl("txtIP", 2).Enabled = False
             getControl("txtIP", 3).Enabled = False
 
-            getCheckbox("chkDefault", 0).Enabled = True
+            getCheckbox("chkDefault", 0).Enabled = False
             getCheckbox("chkDefault", 0).CheckState = CheckState.Checked
             getCombobox("cmbAux", 0).Enabled = False
             getCombobox("cmbAux", 0).SelectedIndex = 0
@@ -263,7 +263,7 @@ Partial Friend Class frmIRDBAction
     ''' </summary>
     Public Sub SetEZMode()
         For i As Short = 0 To 2
-            If Mid(getControl("txtAction", i).Text, 7, 5) = "01 AB" And getCheckbox("chkBinary", i).CheckState = CheckState.Checked And Len(getControl("txtAction", i).Text) = 23 Or Len(getControl("txtAction", i).Text) = 24 Then
+            If Mid(getControl("txtAction", i).Text, 7, 5) = "01 AB" And getCheckbox("chkBinary", i).CheckState = CheckState.Checked And (Len(getControl("txtAction", i).Text) = 23 Or Len(getControl("txtAction", i).Text) = 24) Then
                 getCheckbox("chkEZ", i).CheckState = CheckState.Checked
                 getRadiobutton("optShort", i).Checked = True
                 ' The stored 0-based switch number is shown 1-based again, the reverse of
@@ -271,7 +271,7 @@ Partial Friend Class frmIRDBAction
                 getControl("txtSNr", i).Text = CStr(FromHex(Mid(getControl("txtAction", i).Text, 13)) + 1)
                 getControl("txtSWert", i).Text = CStr(FromHex(Mid(getControl("txtAction", i).Text, 19)))
             End If
-            If Mid(getControl("txtAction", i).Text, 7, 5) = "02 AB" And getCheckbox("chkBinary", i).CheckState = CheckState.Checked And Len(getControl("txtAction", i).Text) = 53 Or Len(getControl("txtAction", i).Text) = 54 Then
+            If Mid(getControl("txtAction", i).Text, 7, 5) = "02 AB" And getCheckbox("chkBinary", i).CheckState = CheckState.Checked And (Len(getControl("txtAction", i).Text) = 53 Or Len(getControl("txtAction", i).Text) = 54) Then
                 getCheckbox("chkEZ", i).CheckState = CheckState.Checked
                 getRadiobutton("optLong", i).Checked = True
                 ' cmbTyp index is system minus 1, matching the +1 in FormatEZControl.
