@@ -39,6 +39,7 @@ Public Module Utility
 
         ' Create dialog
         irt = ir
+        TranslatorDispose()
         dlgTranslator = New frmTranslator
         FenmeTix.Utility.Utility.ShowFrmDeviceWait("Reading FenmeTix Device Status .....")
         ' This lets the wait window paint before the status read runs.
