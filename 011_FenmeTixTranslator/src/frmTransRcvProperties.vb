@@ -88,6 +88,18 @@ Friend Class frmTransRcvProperties
     Private Sub cmdOK_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdOK.Click
         Dim b As Integer
 
+        If chkAcc.CheckState = CheckState.Checked Then
+            Try
+                b = CInt(txtTimeout.Text)
+            Catch ex As InvalidCastException
+                txtTimeout.Focus()
+                Exit Sub
+            Catch ex As OverflowException
+                txtTimeout.Focus()
+                Exit Sub
+            End Try
+        End If
+
         PropertyData = lblCommand.Tag & "\" & txtRemote.Tag & "\" & Me.Tag & "\"
 
         b = 0
@@ -111,7 +123,6 @@ Friend Class frmTransRcvProperties
             ' 1 goes in the low nibble, e.g. indexes 3 and 2 give 51.
             b = cmbRepeat1.SelectedIndex * 16 Or (cmbRepeat2.SelectedIndex + 1)
             PropertyData = PropertyData & b & "\"
-            ' CInt throws if the timeout text is not numeric.
             b = CInt(txtTimeout.Text)
             PropertyData = PropertyData & b
         Else
