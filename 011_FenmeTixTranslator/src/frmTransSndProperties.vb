@@ -25,9 +25,10 @@ Friend Class frmTransSndProperties
         PropertyData = b
 
         If txtTimeout.Enabled = True Then
-            value = txtTimeout.Text
-            If value < 0 Then value = 0
-            If value > 4000 Then value = 4000
+            Dim t As Double = Val(txtTimeout.Text)
+            If t < 0 Then t = 0
+            If t > 4000 Then t = 4000
+            value = t
             PropertyData = PropertyData & "\" & value
         Else
             PropertyData = PropertyData & "\" & 0
