@@ -452,7 +452,7 @@ Friend Class frmTranslator
 			Com.multi_num = 0
 		End If
 
-		If (Mid(nod.Name, 1, 3) = "RCV") Or (Mid(nod.Name, 1, 3) = "MAC") Then
+		If (Mid(nod.Name, 1, 3) = "RCV") Or (Mid(nod.Name, 1, 3) = "MAC") Or (Mid(nod.Name, 1, 3) = "TOG") Then
          Com.setup = GetTagToken(CStr(nod.Tag), 5)
 			Com.type = GetTagToken(CStr(nod.Tag), 3)
 
