@@ -905,6 +905,7 @@ Friend Class frmTranslator
       FillInputProperties(CStr(nodMenu.Tag), dlg)
 
       dlg.ShowDialog()
+      dlg.Dispose()
 
       ' The dialog hands back a whole tag through PropertyData, and the node changes only when it
       ' is non-empty. The icon follows type token 3: 2 or 3 gives the volume macro icon, 1 the
@@ -1058,6 +1059,7 @@ Friend Class frmTranslator
       End If
 
       dlg.ShowDialog()
+      dlg.Dispose()
 
       If PropertyData <> "" Then
          ' The dialog returns the tokens from target_mask on. Remote, command and type are kept.
@@ -1078,6 +1080,7 @@ Friend Class frmTranslator
       dlg = New frmTransRemProperties
       FillRemProperties(CStr(nodMenu.Tag), dlg)
       dlg.ShowDialog()
+      dlg.Dispose()
 
       If PropertyData <> "" Then
          nodMenu.Tag = PropertyData
@@ -1095,6 +1098,7 @@ Friend Class frmTranslator
       dlg = New frmTransRemProperties
       FillRemProperties(CStr(nodMenu.Tag), dlg)
       dlg.ShowDialog()
+      dlg.Dispose()
 
       If PropertyData <> "" Then
          nodMenu.Tag = PropertyData
