@@ -37,6 +37,7 @@ Public Module LearnIR
     Public Sub ShowLearnIR(ByVal ir As CalriTix, ByVal remote As String, ByVal command As String, ByVal parent As System.Windows.Forms.Form, ByVal xsize As Integer, ByVal ysize As Integer, ByVal resize As Boolean, ByVal modal As Boolean)
         If LearnIRVisible() Then Exit Sub
         irt = ir
+        LearnIRDispose()
         dlgLearn = New frmLearn
         If Not (IsNothing(parent)) Then
             dlgLearn.TopLevel = False

@@ -61,6 +61,7 @@ Public Module DeviceMode
             Return
         End If
         irt = ir
+        DeviceModeDispose()
         ShowFrmDeviceWait(parent, "Reading FenmeTix Device Status .....")
         Dim o As Object
         Dim mi As MODEINFO

@@ -16,6 +16,7 @@ Public Module SendIR
         ' Only one dialog at a time.
         If SendIRVisible() Then Exit Sub
         irt = ir
+        SendIRDispose()
         dialg = New frmSendFree
         If Not IsNothing(parent) Then
             ' A top-level form cannot be added to another control's Controls.

@@ -48,6 +48,7 @@ Public Module IRDB
     Public Sub ShowIRDB(ByVal ir As CalriTix, ByVal parent As Form, ByVal xsize As Integer, ByVal ysize As Integer, ByVal resize As Boolean)
         If IRDBVisible() Then Exit Sub
         If Not ReadInfo(ir) Then Exit Sub
+        IRDBDispose()
         dbDialog = New frmDeviceDB
         ShowDialog(dbDialog, parent, xsize, ysize, resize)
     End Sub
@@ -55,6 +56,7 @@ Public Module IRDB
     Public Sub ShowHTML(ByVal ir As CalriTix, ByVal parent As Form, ByVal xsize As Integer, ByVal ysize As Integer, ByVal resize As Boolean)
         If HTMLVisible() Then Exit Sub
         If Not ReadInfo(ir) Then Exit Sub
+        HTMLDispose()
         htmlDialog = New frmHTML
         ShowDialog(htmlDialog, parent, xsize, ysize, resize)
     End Sub
