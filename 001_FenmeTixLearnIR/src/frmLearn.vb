@@ -41,6 +41,10 @@ Public Class frmLearn
         txtCommand.Items.Clear()
         result = irt.GetCommandlist(txtRemote.Text)
         If IsNothing(result) Then Exit Sub
+        If result.GetType.Name = "NETWORKSTATUS" Then
+            FenmeTixError(result)
+            Exit Sub
+        End If
         If result.GetType.Name <> "COMMANDBUFFER" Then Exit Sub
         commandlist = CType(result, COMMANDBUFFER)
         For i = 0 To commandlist.count - 1

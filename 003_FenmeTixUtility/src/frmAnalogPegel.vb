@@ -177,6 +177,10 @@ Friend Class frmAnalogPegel
             Exit Sub
         End If
 
+        If (rc.GetType().Name = "NETWORKSTATUS") Then
+            Utility.FenmeTixError(CType(rc, FenmeTix.NET.NETWORKSTATUS))
+            Exit Sub
+        End If
         If (rc.GetType().Name <> "COMMANDBUFFER") Then
             Exit Sub
         End If

@@ -51,6 +51,10 @@ Friend Class frmGetIRCode
         cmdRead.Enabled = False
         ret = irt.GetCommandlist(cmbRemote.Text)
         If IsNothing(ret) Then Exit Sub
+        If ret.GetType().Name = "NETWORKSTATUS" Then
+            FenmeTixError(ret)
+            Exit Sub
+        End If
         If Not ret.GetType().Name = "COMMANDBUFFER" Then Exit Sub
         lst = CType(ret, COMMANDBUFFER)
         For i = 0 To lst.count - 1
