@@ -33,6 +33,13 @@ Public Class DevicemodeTests
         Click(f, "cmdSet")
         Assert.Contains(server.Log, Function(l) l.StartsWith("SETMODE device=0.0 mode=0x03"))
         Assert.Throws(Of InvalidOperationException)(Function() OpenForm("frmSetModusEx"))
+
+        ' Firmware "Y" hides the "always RAW" box (bit 5); the bit goes back as the device has it.
+        Text.Encoding.ASCII.GetBytes("Y5.11.02").CopyTo(server.Device, 74)
+        server.Device(4) = &H23
+        DeviceMode.DeviceModeShow(irt, Nothing, 0, 0, False)
+        Click(OpenForm("frmSetModus"), "cmdSet")
+        Assert.Contains(server.Log, Function(l) l.StartsWith("SETMODE device=0.0 mode=0x23"))
     End Sub
 
     <Fact>

@@ -43,6 +43,13 @@ Public Class IRDBTests
         Click(f, "cmdLoad")
         Assert.Equal(Drawing.Color.Red, Ctl(Of TreeView)(f, "tvwRemotes").Nodes("Rtv").Nodes("Ctv-power").ForeColor)
         Assert.Equal("amp,power", EditAction(f))
+        ' A second load replaces what the first one put on the commands.
+        Click(f, "cmdLoad")
+        Assert.Equal("amp,power", EditAction(f))
+        ' A plain action of 24 characters is no EZ command and stays as typed.
+        EditAction(f, "tv,power;amp,power;dvd,1")
+        Assert.Equal("tv,power;amp,power;dvd,1", EditAction(f))
+        Assert.Equal("tv,power;amp,power;dvd,1", EditAction(f))
         Assert.Empty(boxes)
     End Sub
 

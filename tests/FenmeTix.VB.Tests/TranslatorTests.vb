@@ -37,10 +37,15 @@ Public Class TranslatorTests
     Public Sub SavedTableLoadsBack()
         Dim f = ShowEditor()
         BuildTable(f)
+        ' A toggle on dvd.stop, which sends amp.input.
+        Dim remote = Ctl(Of TreeView)(f, "tvwConfig").Nodes.Find("REMkino", True)(0)
+        Dim toggle = remote.Nodes.Add("TOG" & remote.Name & "\dvd@stop", "dvd.stop", "Toggle", "Toggle")
+        toggle.Tag = "dvd\stop\71\65535\0\0\0"
+        toggle.Nodes.Add("SND" & toggle.Name, "amp.input", "CommandSnd", "CommandSnd").Tag = "amp\input\6\65535\0\0\0"
         Dim saved = Dump(Ctl(Of TreeView)(f, "tvwConfig").Nodes)
         Ctl(Of ComboBox)(f, "txtName").Text = "kino"
         Click(f, "cmdSave")
-        Assert.Contains("SAVE TRANSLATION name=kino records=4", server.Log)
+        Assert.Contains("SAVE TRANSLATION name=kino records=6", server.Log)
         Click(f, "cmbExit")
 
         f = ShowEditor()

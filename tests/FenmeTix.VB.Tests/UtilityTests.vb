@@ -49,8 +49,11 @@ Public Class UtilityTests
         Ctl(Of ComboBox)(f, "cmbOnCommand1").SelectedIndex = 0
         Ctl(Of ComboBox)(f, "cmbOffRemote1").SelectedIndex = 1
         Ctl(Of ComboBox)(f, "cmbOffCommand1").SelectedIndex = 1
+        Ctl(Of TextBox)(f, "txtDelay").Text = "300"
         Click(f, "cmdFlash")
         Assert.Contains(server.Log, Function(l) l.StartsWith("ANALOGLEVEL level=120 ") And l.Contains("on=tv/power off=amp/input"))
+        ' The off delay is cut to the 255 seconds that its byte holds.
+        Assert.Equal(255, server.AnalogLevel(14))
     End Sub
 
     <Fact>
