@@ -33,8 +33,7 @@ Public Module DirectIO
       cnt += 1
     Loop While Not success And cnt < 5
     If Not success Then Return Nothing
-    Dim g As New SYSPARMSTATUSBUFFER(USBRxBuf)
-    Return g
+    Return New SYSPARMSTATUSBUFFER(USBRxBuf)
   End Function
 
   Function USBGetDeviceStatus() As NET.MODELINEEX
@@ -49,8 +48,7 @@ Public Module DirectIO
     Loop While success = 0 And cnt < 5
     If success <= 0 Then Return Nothing
     ReDim Preserve USBRxBuf(success - 1)
-    Dim lblGUIIDStatus As New NET.MODELINEEX(USBRxBuf)
-    Return lblGUIIDStatus
+    Return New NET.MODELINEEX(USBRxBuf)
   End Function
 
 
