@@ -15,7 +15,7 @@ Partial Friend Class frmSetModusEx
         Dim MModus2 As Byte
         Dim ModusH As Byte
         Dim p4Relay(15) As Byte
-        Dim ell As FenmeTix.NET.NETWORKSTATUS
+        Dim status As FenmeTix.NET.NETWORKSTATUS
         Dim statout(13) As Byte
 
         MK = DirectCast(dlgSetmodusEx.Tag, FenmeTix.NET.MODELINEEX)
@@ -314,9 +314,9 @@ Partial Friend Class frmSetModusEx
 
         ' On error the wait form is closed and the dialog stays open. System and WLAN settings are
         ' then not sent.
-        ell = irt.SendModeCommand(New FenmeTix.NET.MODECOMMANDEX3(CByte(Asc("W")), MI, MModus2, Modus2, CUInt(tabMode.Tag), ModusH, MTmp, txtHotremote.Text, txtHotcommand.Text, GH, ITmp, S, GTmp, p4Relay, statout))
-        If Not IsNothing(ell) Then
-            FenmeTix.Utility.Utility.FenmeTixError(ell)
+        status = irt.SendModeCommand(New FenmeTix.NET.MODECOMMANDEX3(CByte(Asc("W")), MI, MModus2, Modus2, CUInt(tabMode.Tag), ModusH, MTmp, txtHotremote.Text, txtHotcommand.Text, GH, ITmp, S, GTmp, p4Relay, statout))
+        If Not IsNothing(status) Then
+            FenmeTix.Utility.Utility.FenmeTixError(status)
             FenmeTix.Utility.Utility.DisposeFrmDeviceWait()
             Exit Sub
         End If
