@@ -151,7 +151,6 @@ Friend Class frmAnalogPegel
             cmbOffRemote2.Items.Add(rmt.remotes(i).name)
         Next
         Timer1.Enabled = True
-        cmbOutput.SelectedIndex = 0
     End Sub
 
     Private Sub TrackBar2_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
