@@ -87,10 +87,11 @@ Friend Class frmTransRcvProperties
 
     Private Sub cmdOK_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdOK.Click
         Dim b As Integer
+        Dim timeout As Integer
 
         If chkAcc.CheckState = CheckState.Checked Then
             Try
-                b = CInt(txtTimeout.Text)
+                timeout = CInt(txtTimeout.Text)
             Catch ex As InvalidCastException
                 txtTimeout.Focus()
                 Exit Sub
@@ -123,8 +124,7 @@ Friend Class frmTransRcvProperties
             ' 1 goes in the low nibble, e.g. indexes 3 and 2 give 51.
             b = cmbRepeat1.SelectedIndex * 16 Or (cmbRepeat2.SelectedIndex + 1)
             PropertyData = PropertyData & b & "\"
-            b = CInt(txtTimeout.Text)
-            PropertyData = PropertyData & b
+            PropertyData = PropertyData & timeout
         Else
             If cmbRelais.SelectedIndex > 0 Then
                 ' Relay action index goes in bits 4 to 6 and relay number index from bit 7 up,
