@@ -303,7 +303,6 @@ Partial Friend Class frmSetModusEx
                 If dlgSetmodusEx.getControl("txtAnalog", GI).Enabled Then
                     ' The text is rewritten to the value sent, capped at 255 so that it fits one
                     ' byte.
-                    If getControl("txtAnalog", GI).Text = "" Then getControl("txtAnalog", GI).Text = "0"
                     If Val(getControl("txtAnalog", GI).Text) <= 0 Then getControl("txtAnalog", GI).Text = "0"
                     If Val(getControl("txtAnalog", GI).Text) > 255 Then getControl("txtAnalog", GI).Text = "255"
                     statout(GI + 6) = CUInt(Val(getControl("txtAnalog", GI).Text))
