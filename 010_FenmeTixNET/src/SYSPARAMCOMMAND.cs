@@ -152,7 +152,8 @@ namespace FenmeTix.NET
 			offset+=12;
 
 			bData[offset]=this.broadcast_relay;
-			offset+=1;
+			// The 4-byte slot after the broadcast relay byte stays zero.
+			offset+=1+4;
 
 
 			byte element_33;

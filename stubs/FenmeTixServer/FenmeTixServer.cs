@@ -449,7 +449,7 @@ namespace FenmeTix.Stubs
 					}
 				case FenmeTixCommand.WRITE_SYSPARAM:
 					SysParam = q;
-					Print("SYSPARAM " + q.Length + " bytes");
+					Print("SYSPARAM " + q.Length + " bytes udp_port=" + (q[200] * 256 + q[201]));
 					Ok(c);
 					break;
 				case FenmeTixCommand.STOREWLAN:
@@ -459,9 +459,14 @@ namespace FenmeTix.Stubs
 					break;
 				case FenmeTixCommand.READ_SYSPARAM:
 					{
-						// SYSPARMSTATUSBUFFER is laid out as the parameters of SYSPARAMCOMMAND.
+						// SYSPARMSTATUSBUFFER is laid out as the parameters of SYSPARAMCOMMAND, without
+						// the 4-byte slot after the broadcast relay byte (195).
 						byte[] p = new byte[195];
-						if (SysParam != null) Array.Copy(SysParam, 12, p, 0, p.Length);
+						if (SysParam != null)
+						{
+							Array.Copy(SysParam, 12, p, 0, 183);
+							Array.Copy(SysParam, 199, p, 183, 12);
+						}
 						Reply(c, FenmeTixCommand.STATUS_SYSPARAMETER, p);
 						break;
 					}

@@ -17,12 +17,16 @@ Public Class DevicemodeTests
         Dim f = ShowEditor()
         Ctl(Of CheckBox)(f, "_chkMode_0").Checked = False
         Ctl(Of CheckBox)(f, "_chkMode_1").Checked = True
+        ' A UDP port above 65535 is sent as 65535, in the place the device reads it.
+        Ctl(Of TextBox)(f, "txtUDPPort").Text = "70000"
         Click(f, "cmdSet")
         Assert.Empty(boxes)
         Assert.Contains(server.Log, Function(l) l.StartsWith("SETMODE device=0.0 mode=0x02"))
+        Assert.Contains("SYSPARAM 211 bytes udp_port=65535", server.Log)
         Assert.Equal(2, server.Device(4))
         Dim again = CType(irt.GetDeviceModeEx3(), MODEINFO).stat(0, 0)
         Assert.Equal(2, again.device_mode)
+        Assert.Equal("65535", Ctl(Of TextBox)(ShowEditor(), "txtUDPPort").Text)
     End Sub
 
     <Fact>
