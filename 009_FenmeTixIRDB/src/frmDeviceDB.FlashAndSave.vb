@@ -100,7 +100,8 @@ Partial Class frmDeviceDB
         If cmbDevice.SelectedIndex = -1 Then
             Exit Sub
         End If
-        IRDBSaveLoop()
+        ' True means the upload stopped at &HFFFF, so the incomplete database is not flashed.
+        If IRDBSaveLoop() Then Exit Sub
         Dim dev As Integer = IRDBDevices(cmbDevice.SelectedIndex)
         Dim frm As Form = Me
         ' Walk up to the top-level form so the progress window is centered in screen coordinates
@@ -220,7 +221,7 @@ Partial Class frmDeviceDB
     Private Sub cmdFlashNew_Click()
         Dim flash As New frmFlashProgress
         If cmbDevice.SelectedIndex = -1 Then Exit Sub
-        IRDBSaveLoop()
+        If IRDBSaveLoop() Then Exit Sub
         Dim dev As Integer = IRDBDevices(cmbDevice.SelectedIndex)
         Dim frm As Form = Me
         While frm.TopLevel = False
