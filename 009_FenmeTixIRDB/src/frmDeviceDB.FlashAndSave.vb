@@ -159,6 +159,7 @@ Partial Class frmDeviceDB
         ' 64K device is refused before waiting for the result.
         If (Mid(irdbStatus.flashsize, 1, 3) = "64K") Then
             If ((CDbl(Val(irdbStatus.memsize)) * 2) > 65535) Then
+                flash.Dispose()
                 flashstatus.lblStat.Text = "IRDB Flash failed - Not enough memory"
                 If flashstatus.Visible = False Then
                     flashstatus.ShowDialog()
@@ -168,6 +169,7 @@ Partial Class frmDeviceDB
         End If
         If (Mid(irdbStatus.flashsize, 1, 4) = "128K") Then
             If ((CDbl(Val(irdbStatus.memsize)) * 2) > 131070) Then
+                flash.Dispose()
                 flashstatus.lblStat.Text = "IRDB Flash failed - Not enough memory"
                 If flashstatus.Visible = False Then
                     flashstatus.ShowDialog()

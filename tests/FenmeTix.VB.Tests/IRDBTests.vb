@@ -10,9 +10,9 @@ Public Class IRDBTests
         Return OpenForm("frmDeviceDB")
     End Function
 
-    ''' <summary>Right-clicks tv.power and, in the action editor, gives it the action text or
-    ''' returns the text shown.</summary>
-    Private Function EditAction(f As Form, Optional text As String = Nothing) As String
+    ''' <summary>Right-clicks tv.power (or another command of tv) and, in the action editor, gives
+    ''' it the action text or returns the text shown.</summary>
+    Private Function EditAction(f As Form, Optional text As String = Nothing, Optional command As String = "power") As String
         Dim shown As String = Nothing
         onOpen("frmIRDBAction") = Sub(a)
                                       Dim box = Ctl(Of TextBox)(a, "_txtAction_0")
@@ -21,7 +21,7 @@ Public Class IRDBTests
                                       Click(a, "cmdOK")
                                   End Sub
         Dim tree = Ctl(Of TreeView)(f, "tvwRemotes")
-        RightClick(tree, tree.Nodes("Rtv").Nodes("Ctv-power"))
+        RightClick(tree, tree.Nodes("Rtv").Nodes("Ctv-" & command))
         Return shown
     End Function
 
@@ -78,6 +78,23 @@ Public Class IRDBTests
         Click(f, "cmdFlash")
         Assert.Contains(server.Log, Function(l) l.StartsWith("FLASHIRDB device=0.0"))
         Assert.Equal("IRDB Flash OK 10", status)
+
+        ' A database that needs more than the flash holds is refused, and the progress window goes.
+        Click(f, "cmbExit")
+        For i = 1 To 21
+            server.AddCommand("tv", "key" & i, "")
+        Next
+        f = ShowDatabase()
+        For i = 1 To 21
+            EditAction(f, "amp,power", "key" & i)
+        Next
+        onOpen("frmIRDBStatus") = Sub(st)
+                                      status = Ctl(Of Label)(st, "lblStat").Text
+                                      st.Close()
+                                  End Sub
+        Click(f, "cmdFlash")
+        Assert.Equal("IRDB Flash failed - Not enough memory", status)
+        Assert.DoesNotContain(Application.OpenForms.Cast(Of Form), Function(o) o.Name = "frmFlashProgress")
     End Sub
 
     <Fact>
