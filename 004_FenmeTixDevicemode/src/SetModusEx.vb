@@ -241,15 +241,18 @@ Module SetModusEx
         Loop Until num > 8
         If num = 9 Then Exit Sub
         ' While the SBUS slot has a baud code, cmbIO shows "RS232 Port" as its last item and is
-        ' locked. Otherwise the item is removed and index 0 selected.
+        ' locked. Otherwise, when the item was there, it is removed, index 0 selected and the
+        ' combo unlocked, so a lock set elsewhere (status slot 0) stays in place.
         If (RS232Settings(num) And 7) Then
             If dlgSetmodusEx.cmbIO.Items.IndexOf("RS232 Port") = -1 Then dlgSetmodusEx.cmbIO.Items.Add("RS232 Port")
             dlgSetmodusEx.cmbIO.SelectedIndex = dlgSetmodusEx.cmbIO.Items.Count - 1
             dlgSetmodusEx.cmbIO.Enabled = False
         Else
-            If dlgSetmodusEx.cmbIO.Items.IndexOf("RS232 Port") <> -1 Then dlgSetmodusEx.cmbIO.Items.RemoveAt(dlgSetmodusEx.cmbIO.Items.IndexOf("RS232 Port"))
-            dlgSetmodusEx.cmbIO.SelectedIndex = 0
-            dlgSetmodusEx.cmbIO.Enabled = True
+            If dlgSetmodusEx.cmbIO.Items.IndexOf("RS232 Port") <> -1 Then
+                dlgSetmodusEx.cmbIO.Items.RemoveAt(dlgSetmodusEx.cmbIO.Items.IndexOf("RS232 Port"))
+                dlgSetmodusEx.cmbIO.SelectedIndex = 0
+                dlgSetmodusEx.cmbIO.Enabled = True
+            End If
         End If
     End Sub
     Private Sub CheckRS232_IRInput()
@@ -265,7 +268,7 @@ Module SetModusEx
             dlgSetmodusEx.lblIRInput.Enabled = False
             dlgSetmodusEx.cmbIRInput.SelectedIndex = dlgSetmodusEx.cmbIRInput.Items.Count - 1
         Else
-            ' Unlike the SBUS case, the combo is reset and unlocked only when the "RS232 Port"
+            ' As in the SBUS case, the combo is reset and unlocked only when the "RS232 Port"
             ' item was present, so a lock set elsewhere stays in place.
             If dlgSetmodusEx.cmbIRInput.Items.IndexOf("RS232 Port") <> -1 Then
                 dlgSetmodusEx.cmbIRInput.Items.RemoveAt(dlgSetmodusEx.cmbIRInput.Items.IndexOf("RS232 Port"))
