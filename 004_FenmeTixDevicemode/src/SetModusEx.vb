@@ -358,6 +358,9 @@ OKX:
         Dim i As Integer
 
         dlgSetmodusEx.cmbRS232Port.Items.Clear()
+        ' The arrays are module-wide, so a slot keeps no role or setting of an earlier dialog.
+        ReDim RS232Port(9)
+        ReDim RS232Settings(9)
         i = 0
         If (stat.features3 And &H10000000) Then
             RS232Multiport = True

@@ -47,6 +47,33 @@ Public Class DevicemodeTests
     End Sub
 
     <Fact>
+    Public Sub SerialBusLocksTheIOChoiceOnlyWhileItHasABaudRate()
+        Text.Encoding.ASCII.GetBytes("D6.10.05").CopyTo(server.Device, 74)
+        server.Device(18) = server.Device(18) Or 1      ' features2 &H10000: an SBUS serial slot
+        server.Device(34) = 1                           ' extended_mode_ex(6) bit 0: the SBUS slot is in use
+        Dim f = ShowEditor()
+        Dim io = Ctl(Of ComboBox)(f, "cmbIO")
+        Assert.Equal("RS232 Port", io.Text)
+        Assert.False(io.Enabled)
+
+        ' Opened again with the slot unused, the earlier device's setting is gone.
+        server.Device(34) = 0
+        Click(f, "cmdEnde")
+        f = ShowEditor()
+        io = Ctl(Of ComboBox)(f, "cmbIO")
+        Assert.DoesNotContain("RS232 Port", io.Items.Cast(Of String))
+        Assert.True(io.Enabled)
+
+        ' Status slot 0 in use keeps the state input chosen and locked.
+        server.Device(17) = server.Device(17) Or &H40   ' features2 &H4000: status slot 0
+        server.Device(44) = 1                           ' status_mode(0): output 1
+        Click(f, "cmdEnde")
+        io = Ctl(Of ComboBox)(ShowEditor(), "cmbIO")
+        Assert.Equal(1, io.SelectedIndex)
+        Assert.False(io.Enabled)
+    End Sub
+
+    <Fact>
     Public Sub FirmwareIsListedAndFlashed()
         Dim f = ShowEditor()
         Dim listed As String() = Nothing
