@@ -460,7 +460,7 @@ namespace FenmeTix.Stubs
 				case FenmeTixCommand.READ_SYSPARAM:
 					{
 						// SYSPARMSTATUSBUFFER is laid out as the parameters of SYSPARAMCOMMAND, without
-						// the 4-byte slot after the broadcast relay byte (195).
+						// the 4-byte slot after the broadcast relay byte (request bytes 195-198).
 						byte[] p = new byte[195];
 						if (SysParam != null)
 						{
